@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmBase_datos_buscar
+Partial Class frmBase_datos
     Inherits System.Windows.Forms.Form
 
     'Form reemplaza a Dispose para limpiar la lista de componentes.
@@ -239,7 +239,7 @@ Partial Class frmBase_datos_buscar
         Me.txtNombre_base_datos.TabIndex = 4
         Me.txtNombre_base_datos.Text = "TP"
         '
-        'frmBase_datos_buscar
+        'frmBase_datos
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -263,7 +263,7 @@ Partial Class frmBase_datos_buscar
         Me.Controls.Add(Me.txtServidor)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "frmBase_datos_buscar"
+        Me.Name = "frmBase_datos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Buscar la Base de datos"
         Me.StatusStrip1.ResumeLayout(False)

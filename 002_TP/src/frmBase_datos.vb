@@ -3,7 +3,7 @@ Imports Melrilia_Datos_TP.Module1
 Imports Melrilia_Datos_TP
 Imports DrabeTor
 
-Public Class frmBase_datos_buscar
+Public Class frmBase_datos
     ''' <summary>
     ''' Starts True so any way out other than a successful Aplicar reports a cancel.
     ''' </summary>

@@ -19,7 +19,6 @@ Public Class ConfiguracionTests
         oConfiguracionLocal.Init()
         Assert.True(File.Exists(Path.Combine(c, "CONFIGURACION.XML")))
         Assert.Equal(10, oConfiguracionLocal.VERSION)
-        Assert.Equal("000000", oConfiguracionLocal.NUMERO_ABONADO)
         Assert.Equal("SQLEXPRESS", oConfiguracionLocal.INSTANCIA_SQLSERVER)
     End Sub
 

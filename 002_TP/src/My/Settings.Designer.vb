@@ -57,7 +57,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://services.example:5001/VERSIONES.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/VERSIONES.asmx")>  _
         Public ReadOnly Property TP_wsVERSION_VERSIONES() As String
             Get
                 Return CType(Me("TP_wsVERSION_VERSIONES"),String)
@@ -67,10 +67,20 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://services.example:5001/TABLA_LLAVES.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/TABLA_LLAVES.asmx")>  _
         Public ReadOnly Property TP_wsLLAVES_TABLA_LLAVES() As String
             Get
                 Return CType(Me("TP_wsLLAVES_TABLA_LLAVES"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/AbonadosTP.asmx")>  _
+        Public ReadOnly Property TP_WSMelriliaAbonadosTP_AbonadosTP() As String
+            Get
+                Return CType(Me("TP_WSMelriliaAbonadosTP_AbonadosTP"),String)
             End Get
         End Property
     End Class

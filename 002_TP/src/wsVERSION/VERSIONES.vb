@@ -8,7 +8,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace WSMelriliaVersion
+Namespace wsVERSION
     
     ''' <summary>
     ''' Client proxy for the version service, built on SoapHttpClientProtocol. Every operation takes
@@ -20,7 +20,7 @@ Namespace WSMelriliaVersion
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Web.Services.WebServiceBindingAttribute(Name:="ServiceVersionSoap", [Namespace]:="http://www.softhouse.example/WebServiceVersiones/")>  _
-    Public Class ServiceVersion
+    Public Class VERSIONES
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
         ''' <summary>
@@ -100,7 +100,7 @@ Namespace WSMelriliaVersion
             ' needs no code change. This assignment runs through the shadowed setter. At this
             ' point the base Url is still its initial value, so the credential reset in the setter
             ' cannot fire.
-            Me.Url = My.MySettings.Default.TP_WSMelriliaVersion_ServiceVersion
+            Me.Url = My.MySettings.Default.TP_wsVERSION_VERSIONES
             ' Order matters here: assigning through the shadowed UseDefaultCredentials property
             ' sets the explicit flag to True, and the next line sets it back to False. A local
             ' endpoint therefore starts with default credentials that count as implicit, so a
