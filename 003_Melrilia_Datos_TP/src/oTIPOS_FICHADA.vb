@@ -1,0 +1,16 @@
+''' <summary>Tabla de tipos TIPOS_FICHADA: tipo de fichada (entrada, salida).</summary>
+Public Class oTIPOS_FICHADA
+
+    Public Shared ReadOnly Property DESCRIPCION(tipo As mTipos.TiposFichadaENUM) As String
+        Get
+            Using cn As New SqlConnection(CADENA_CONEXION_SQLSERVER)
+                cn.Open()
+                Using cmd As New SqlCommand("SELECT DESCRIPCION FROM TIPOS_FICHADA WHERE TIPO = @TIPO", cn)
+                    cmd.Parameters.AddWithValue("@TIPO", CByte(tipo))
+                    Return Convert.ToString(cmd.ExecuteScalar())
+                End Using
+            End Using
+        End Get
+    End Property
+
+End Class
