@@ -58,7 +58,7 @@ Public Class frmArchivos_convenios
 			T.Commit()
 		End Using
 		' The grid row is removed only after the commit succeeds.
-		dg1.Rows.Remove(dg1.CurrentRow)
+		CType(dg1.CurrentRow.DataBoundItem, DataRowView).Delete()
 		MessageBox.Show("El registro ha sido borrado.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
 	End Sub
 
@@ -119,7 +119,7 @@ Public Class frmArchivos_convenios
         If Not f.CANCELADO Then
             ' Drops the old row from the bound table first, so importing the re-read row does not
             ' give the CODIGO key two rows.
-            dg1.Rows.Remove(dg1.CurrentRow)
+            CType(dg1.CurrentRow.DataBoundItem, DataRowView).Delete()
             Using CN As New SqlConnection(CADENA_CONEXION_SQLSERVER)
                 CN.Open()
                 Dim T As SqlTransaction = CN.BeginTransaction

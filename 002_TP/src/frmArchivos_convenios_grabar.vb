@@ -120,14 +120,14 @@ Public Class frmArchivos_convenios_grabar
         End If
 
         Me.CANCELADO = False
-        ' Hidden rather than closed, so the caller can still read the field values after the
-        ' dialog returns.
-        Me.Hide()
+        ' Closing a modal dialog does not dispose it, so the caller can still read the field values
+        ' after the dialog returns.
+        Me.Close()
 
     End Sub
     Private Sub cmdCancelar_Click(sender As Object, e As EventArgs) Handles cmdCancelar.Click
         Me.CANCELADO = True
-        Me.Hide()
+        Me.Close()
     End Sub
     Private Sub txtDescripcion_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtDescripcion.KeyPress
         KeyPressed(e, TODO)

@@ -135,7 +135,7 @@ Public Class frmArchivos_horarios
 
                     ' The old grid row is removed before the refreshed one is imported, so the
                     ' CODIGO primary key is not held twice.
-                    dg.Rows.Remove(dg.CurrentRow)
+                    CType(dg.CurrentRow.DataBoundItem, DataRowView).Delete()
 
                     Using da As New SqlClient.SqlDataAdapter(oTABLA_HORARIOS.SQL & " WHERE CODIGO = " & horarioCodigo, CADENA_CONEXION_SQLSERVER)
                         Dim dt As New DataTable
@@ -174,7 +174,7 @@ Public Class frmArchivos_horarios
 
         ' The row leaves the grid only after the commit, so a failed delete leaves the list as it
         ' was.
-        dg.Rows.Remove(dg.CurrentRow)
+        CType(dg.CurrentRow.DataBoundItem, DataRowView).Delete()
 
         MessageBox.Show("El registro ha sido borrado.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub

@@ -43,15 +43,15 @@ Public Class frmArchivos_horarios_grabar
             Exit Sub
         End If
 
-        ' Hiding ends ShowDialog while leaving CANCELADO and the table readable by the caller.
+        ' Closing ends ShowDialog while leaving CANCELADO and the table readable by the caller.
         CANCELADO = False
-        Me.Hide()
+        Me.Close()
 
     End Sub
 
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
         CANCELADO = True
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub txtTol_entrada_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
@@ -146,7 +146,7 @@ Public Class frmArchivos_horarios_grabar
                 If Not hay_superposicion Then
 
                     ' The edited shift is replaced by a new row rather than changed in place.
-                    dg.Rows.Remove(dg.CurrentRow)
+                    CType(dg.CurrentRow.DataBoundItem, DataRowView).Delete()
 
                     HORA_ENTRADA = .HORA_ENTRADA
                     HORA_SALIDA = .HORA_SALIDA
@@ -188,7 +188,7 @@ Public Class frmArchivos_horarios_grabar
         End If
 
         ' On the bound grid this deletes the underlying row, and Aceptar makes the deletion final.
-        dg.Rows.Remove(dg.CurrentRow)
+        CType(dg.CurrentRow.DataBoundItem, DataRowView).Delete()
         MessageBox.Show("El registro ha sido borrado.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub

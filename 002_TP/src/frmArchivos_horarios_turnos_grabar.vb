@@ -334,10 +334,10 @@ Public Class frmArchivos_horarios_turnos_grabar
       txtHora_inicia_salida.Focus()
     End If
 
-    ' Hide keeps the instance alive, so the caller can read CANCELADO and the minute fields after
-    ' the dialog closes.
+    ' Closing a modal dialog keeps the instance alive, so the caller can read CANCELADO and the
+    ' minute fields after the dialog closes.
     CANCELADO = False
-    Me.Hide()
+    Me.Close()
   End Sub
 
   ''' <summary>
@@ -346,7 +346,7 @@ Public Class frmArchivos_horarios_turnos_grabar
   ''' </summary>
   Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
     CANCELADO = True
-    Me.Hide()
+    Me.Close()
   End Sub
 
   ''' <summary>

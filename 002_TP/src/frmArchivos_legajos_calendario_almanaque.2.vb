@@ -11,12 +11,12 @@ Partial Public Class frmArchivos_legajos_calendario_almanaque
         End If
 
         CANCELADO = False
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub CancelarToolStripButton_Click(sender As System.Object, e As System.EventArgs) Handles CancelarToolStripButton.Click
         CANCELADO = True
-        Me.Hide()
+        Me.Close()
     End Sub
 
 End Class

@@ -29,7 +29,15 @@ Partial Public Class frmArchivos_legajos_calendario_almanaque
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
 
-    Dim CANCELADO As Boolean = True
+    Public CANCELADO As Boolean = True
+    ''' <summary>
+    ''' Set by the caller before showing the form; every calendar read is for this legajo.
+    ''' </summary>
+    Public PARAMETRO_LEGAJO As String
+    ''' <summary>
+    ''' The twelve month tables the grids are bound to; the caller reads the chosen codes from them.
+    ''' </summary>
+    Public dsMESES As DataSetARCHIVOS_JORNADAS
     ''' <summary>
     ''' This holds the year that was in the box when it got focus, or the year last reloaded.
     ''' Leaving the box with a different year clears the calendars so they do not show days from the

@@ -103,7 +103,7 @@ Public Class frmArchivos_legajos_calendario_editar
                             ' A cell counts as "no schedule" when it is DBNull or holds
                             ' Short.MinValue; only other values produce a row.
                             If idHorario IsNot DBNull.Value AndAlso CShort(idHorario) <> Short.MinValue Then
-                                Dim codigo As String = oTABLA_HORARIOS.get_DESCRIPCION(idHorario)
+                                Dim codigo As String = oTABLA_HORARIOS.DESCRIPCION(idHorario)
                                 ' For example, year 2024, nroMes 3 and a DIA value of 15 give 15
                                 ' March 2024.
                                 Dim dia As Date = DateSerial(Short.Parse(FormParametro.txtAnio.Text), nroMes, rn("DIA" & j))
@@ -147,7 +147,8 @@ Public Class frmArchivos_legajos_calendario_editar
         ' exits early.
         dg3.DataSource = Nothing
         If dg2.CurrentRow Is Nothing Then Exit Sub
-        If e.RowIndex < 0 Then Exit Sub
+        ' Mono raises RowEnter while a deleted row leaves the grid; that row has no data item.
+        If e.RowIndex < 0 OrElse dg2.Rows(e.RowIndex).DataBoundItem Is Nothing Then Exit Sub
 
         Dim fecha As Date = dg2.Rows(e.RowIndex).Cells("dgc2Fecha").Value
         Using cnSQLSERVER As New SqlClient.SqlConnection(CADENA_CONEXION_SQLSERVER)
@@ -200,7 +201,7 @@ Public Class frmArchivos_legajos_calendario_editar
         ' The upper bound is read once, and SelectedRows shrinks after each removal, so index 0 is
         ' always the next selected row.
         For i = 1 To dg2.SelectedRows.Count
-            dg2.Rows.Remove(dg2.SelectedRows(0))
+            CType(dg2.SelectedRows(0).DataBoundItem, DataRowView).Delete()
         Next
 
 

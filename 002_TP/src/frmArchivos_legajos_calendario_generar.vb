@@ -61,9 +61,9 @@ Public Class frmArchivos_legajos_calendario_generar
         End If
 
         CANCELADO = False
-        ' Hide rather than Close, so the caller can still read the dates, weekdays and code after
-        ' the dialog returns.
-        Me.Hide()
+        ' Closing a modal dialog does not dispose it, so the caller can still read the dates,
+        ' weekdays and code after the dialog returns.
+        Me.Close()
 
     End Sub
 
@@ -71,7 +71,7 @@ Public Class frmArchivos_legajos_calendario_generar
     Private Sub cmdCancelar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdCancelar.Click
 
         CANCELADO = True
-        Me.Hide()
+        Me.Close()
 
     End Sub
 

@@ -54,7 +54,7 @@ Public Class frmArchivos_parametros_relojes_monitor
         ' No is the default button, so only an explicit Yes removes the row.
         If MessageBox.Show("Está seguro que desea eliminar el registro?", "ATENCION", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> System.Windows.Forms.DialogResult.No Then
             Dim Codigo As Int16 = CShort(dg.CurrentRow.Cells.Item("dgcCodigo").Value)
-            dg.Rows.Remove(dg.CurrentRow)
+            CType(dg.CurrentRow.DataBoundItem, DataRowView).Delete()
             ' Removing the bound row deletes its DataRow, and accepting changes drops it from
             ' Rows, because GrabarLista reads CODIGO from every row and a deleted row's values
             ' cannot be read.

@@ -123,7 +123,7 @@ Public Class frmArchivos_tabla_areas
 
             ' The old row leaves the bound grid before the reread row is imported, so the code is
             ' not listed twice.
-            dg.Rows.Remove(dg.CurrentRow)
+            CType(dg.CurrentRow.DataBoundItem, DataRowView).Delete()
 
             Using oConn As New Global.System.Data.SqlClient.SqlConnection(CADENA_CONEXION_SQLSERVER)
 
@@ -182,7 +182,7 @@ Public Class frmArchivos_tabla_areas
 
             oTABLA_AREAS.DELETE(oTran, Codigo)
 
-            dg.Rows.Remove(dg.CurrentRow)
+            CType(dg.CurrentRow.DataBoundItem, DataRowView).Delete()
 
             oTran.Commit()
 

@@ -118,7 +118,7 @@ Public Class frmArchivos_tabla_grupos
         Dim sSQL As String
 
         ' borra el registro de la grilla
-        dg.Rows.Remove(dg.CurrentRow)
+        CType(dg.CurrentRow.DataBoundItem, DataRowView).Delete()
 
         ' se trae un registro desde la base de datos
         Using cnn As New SqlConnection(Melrilia_Datos_TP.CADENA_CONEXION_SQLSERVER)
@@ -181,7 +181,7 @@ Public Class frmArchivos_tabla_grupos
             Melrilia_Datos_TP.oTABLA_GRUPOS.DELETE(tr, iID)
             ' Removing the grid row also removes it from the bound table, so the grid and the
             ' count match the delete before Totaliza runs.
-            dg.Rows.Remove(dg.CurrentRow)
+            CType(dg.CurrentRow.DataBoundItem, DataRowView).Delete()
             tr.Commit()
         End Using
 

@@ -104,7 +104,7 @@ Public Class frmArchivos_tabla_legajos
                     oTABLA_LEGAJOS.UPDATE(TR, .txtLegajo.Text, .txtNombre.Text, .txtNumero_documento.Text, CType(.txtTipo_sexo.SelectedValue, Byte), .chkContabilizar_horas_extras.Checked, .txtCodigo_area.SelectedValue.ToString, .txtCodigo_grupo.SelectedValue.ToString, .txtCodigo_reloj.SelectedValue, TIPO_HORARIO, .txtCodigo_convenio.SelectedValue, .chkExportar_novedades.Checked, .txtObservaciones.Text, .chkActivo.Checked)
                     TR.Commit()
 
-                    dg.Rows.Remove(dg.CurrentRow)
+                    CType(dg.CurrentRow.DataBoundItem, DataRowView).Delete()
 
                     Using DAP As New SqlDataAdapter(oTABLA_LEGAJOS.SQL & " WHERE TABLA_LEGAJOS.LEGAJO = @LEGAJO", CN)
                         DAP.SelectCommand.Parameters.AddWithValue("@LEGAJO", .txtLegajo.Text)

@@ -264,10 +264,10 @@ Public Class frmArchivos_tabla_legajos_grabar
             End If
         End If
 
-        ' Hide ends a modal ShowDialog and keeps the entered values in the controls. CANCELADO =
+        ' Close ends a modal ShowDialog and keeps the entered values in the controls. CANCELADO =
         ' False is what tells this apart from a cancel.
         CANCELADO = False
-        Me.Hide()
+        Me.Close()
 
     End Sub
 

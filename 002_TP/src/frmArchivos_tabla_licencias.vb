@@ -70,7 +70,7 @@ Public Class frmArchivos_tabla_licencias
             .ShowDialog()
             If .cancelado = False Then
                 ' The old row is dropped so the reloaded copy does not appear twice.
-                dg.Rows.Remove(dg.CurrentRow)
+                CType(dg.CurrentRow.DataBoundItem, DataRowView).Delete()
                 Using cn As New SqlClient.SqlConnection(CADENA_CONEXION_SQLSERVER)
                     cn.Open()
                     Dim trn As SqlClient.SqlTransaction = cn.BeginTransaction()
@@ -102,7 +102,7 @@ Public Class frmArchivos_tabla_licencias
             cn.Open()
             Dim trn As SqlClient.SqlTransaction = cn.BeginTransaction()
             oTABLA_LICENCIAS.DELETE(trn, id)
-            dg.Rows.Remove(dg.CurrentRow)
+            CType(dg.CurrentRow.DataBoundItem, DataRowView).Delete()
             trn.Commit()
         End Using
         MessageBox.Show("El registro ha sido borrado.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -82,7 +82,7 @@ Public Class frmArchivos_tabla_relojes
         If f.CANCELADO = False Then
 
             'borro la fila
-            dg.Rows.Remove(dg.CurrentRow)
+            CType(dg.CurrentRow.DataBoundItem, DataRowView).Delete()
 
             'traigo la nueva fila contra la base y no la cargo desde el formulario fichador porque tengo que cargar 
             'la descripcion del tipo de reloj (viene de una base diferente)
@@ -123,7 +123,7 @@ Public Class frmArchivos_tabla_relojes
             ' delete leaves both the row and the table unchanged.
             Dim trans As SqlTransaction = oDB.BeginTransaction
             oTABLA_RELOJES.DELETE(trans, iCodigo)
-            dg.Rows.Remove(dg.CurrentRow)
+            CType(dg.CurrentRow.DataBoundItem, DataRowView).Delete()
             trans.Commit()
         End Using
         Totaliza()

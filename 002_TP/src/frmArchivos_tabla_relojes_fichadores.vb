@@ -147,8 +147,8 @@ Public Class frmArchivos_tabla_relojes_fichadores
                     SQL_TRANSACTION.Commit()
                 End Using
                 CANCELADO = False
-                ' Hidden rather than closed, so the caller can still read CANCELADO afterwards.
-                Me.Hide()
+                ' Closing a modal dialog does not dispose it, so the caller can still read CANCELADO.
+                Me.Close()
             End If
 
         End If

@@ -181,9 +181,9 @@ Public Class frmBuscarLegajos1
 
 
         Me.CANCELADO = False
-        ' Hides instead of closing so the caller can still read CANCELADO and SQL_WHERE
-        ' afterwards.
-        Me.Hide()
+        ' Closing a modal dialog does not dispose it, so the caller can still read CANCELADO and
+        ' SQL_WHERE afterwards.
+        Me.Close()
     End Sub
 
     Private Sub frmBuscarLegajos1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -200,7 +200,7 @@ Public Class frmBuscarLegajos1
 
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
         Me.CANCELADO = True
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub txtCuil_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCuil.KeyPress

@@ -11,14 +11,14 @@ Public Class frmBuscarLegajos2
 
             Legajo = dg.CurrentRow.Cells("dgcLegajo").Value.ToString()
             Cancelado = False
-            Me.Hide()
+            Me.Close()
 
         End If
     End Sub
 
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
         Cancelado = True
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub dg_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dg.KeyDown

@@ -34,7 +34,7 @@ Public Class frmBuscar_tipos_horario
         If e.KeyCode = Keys.F12 Then lv_Click(sender, e)
         If e.KeyCode = Keys.Escape Then
             CANCELADO = True
-            Me.Hide()
+            Me.Close()
         End If
     End Sub
 
@@ -46,8 +46,8 @@ Public Class frmBuscar_tipos_horario
             ' The TIPO text must parse as a Byte, 0 to 255, or this throws.
             TIPO = Byte.Parse(lv.SelectedItems(0).SubItems(1).Text)
             CANCELADO = False
-            ' Hides instead of closing so the caller can still read TIPO and CANCELADO.
-            Me.Hide()
+            ' Closing a modal dialog does not dispose it, so the caller can still read TIPO and CANCELADO.
+            Me.Close()
         End If
     End Sub
 
