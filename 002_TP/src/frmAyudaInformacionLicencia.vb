@@ -11,7 +11,7 @@ Public Class frmAyudaInformacionLicencia
     End Sub
 
     Private Sub cmdAceptar_Click(sender As Object, e As EventArgs) Handles cmdAceptar.Click
-        Me.Hide()
+        Me.Close()
     End Sub
 
 End Class

@@ -45,12 +45,12 @@ Public Class frmBase_datos
 
         MessageBox.Show("La ubicación de la base de datos ha sido establecida.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Information)
         cancelado = False
-        ' Hidden, not closed, so the caller can still read cancelado.
-        Me.Hide()
+        ' A modal form is not disposed by Close, so the caller can still read cancelado.
+        Me.Close()
     End Sub
 
     Private Sub cmdCancelar_Click(sender As Object, e As EventArgs) Handles cmdCancelar.Click
         cancelado = True
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class

@@ -18,7 +18,7 @@ Public Class frmHabilitacionLicenciaUsoFingerprint
         If Date.Today <= oHabilitacionLicenciaUsoRemotaFingerprint.FechaVencidaFingerprint Then
             MessageBox.Show("La licencia de uso ha sido habilitada hasta el " & Format(oHabilitacionLicenciaUsoRemotaFingerprint.FechaVencidaFingerprint, "dd/MM/yyyy") & ".", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Information)
             cancelado = False
-            Me.Hide()
+            Me.Close()
         Else
             MessageBox.Show("El servicio de licencias no ha habilitado el uso del sistema en este equipo." & vbCrLf & vbCrLf & "Comuníquese con el soporte técnico e indique el número de abonado y el fingerprint.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
@@ -26,7 +26,7 @@ Public Class frmHabilitacionLicenciaUsoFingerprint
 
     Private Sub cmdCancelar_Click(sender As Object, e As EventArgs) Handles cmdCancelar.Click
         cancelado = True
-        Me.Hide()
+        Me.Close()
     End Sub
 
 End Class
