@@ -1452,8 +1452,8 @@ Public Class ClassProcesoFichadasLegajo
             'preguntas si es licencia
             drJORNADAS_NEW.LICENCIA = Not drJornadas.IsCODIGO_LICENCIANull
             If Not Jusificaciones.Length = 0 Then
-                ' Removes the final two characters of the last separator.
-                drJORNADAS_NEW.EXCEPCIONES = Mid$(Jusificaciones, 1, Jusificaciones.Length - 2)
+                ' Removes the last separator ("; " after a flag, ";" after a licence or justification).
+                drJORNADAS_NEW.EXCEPCIONES = Jusificaciones.TrimEnd(" "c, ";"c)
             Else
                 drJORNADAS_NEW.EXCEPCIONES = ""
             End If
@@ -1650,7 +1650,7 @@ Public Class ClassProcesoFichadasLegajo
             drJORNADAS_NEW.LICENCIA = Not drJornadas.IsCODIGO_LICENCIANull
 
             If Not Jusificaciones.Length = 0 Then
-                drJORNADAS_NEW.EXCEPCIONES = Mid$(Jusificaciones, 1, Jusificaciones.Length - 2)
+                drJORNADAS_NEW.EXCEPCIONES = Jusificaciones.TrimEnd(" "c, ";"c)
             Else
                 drJORNADAS_NEW.EXCEPCIONES = ""
             End If
@@ -1663,7 +1663,7 @@ Public Class ClassProcesoFichadasLegajo
         drResumen.LEGAJO = LEGAJO
         drResumen.NOMBRE = oTABLA_LEGAJOS.SELECT_NOMBRE(LEGAJO)
         drResumen.DESCRIPCION_CONVENIO = LEGAJO_DESCRIPCION_CONVENIO
-        drResumen.DESCRIPCION_GRUPO = DESCRIPCION_GRUPO
+        drResumen.DESCRIPCION_GRUPO = LEGAJO_DESCRIPCION_GRUPO
         drResumen.HORAS_NORMALES = CALENDARIO_HORAS_NORMALES
         For i As Integer = 0 To dsInforme.JORNADAS.Count - 1 Step 1
             Dim drJornadas As DataSetLISTADOS_INFORME_CONTROL.JORNADASRow = dsInforme.JORNADAS(i)

@@ -106,7 +106,7 @@ Public Class frmListados_movimientos_informe_excepciones
         ' Short.MinValue is the stored marker for "no group". Procesar writes it back the same
         ' way.
         If DrabeTor.oConfiguracionLocal.INFORMES_CODIGO_GRUPO <> Short.MinValue Then
-            txtCodigo_grupo.SelectedValue = DrabeTor.oConfiguracionLocal.INFORMES_CODIGO_GRUPO
+            txtCodigo_grupo.SelectedValue = DrabeTor.oConfiguracionLocal.INFORMES_CODIGO_GRUPO.ToString
         End If
 
         If DrabeTor.oConfiguracionLocal.INFORMES_CODIGO_RELOJ <> Short.MinValue Then
@@ -373,7 +373,7 @@ Public Class frmListados_movimientos_informe_excepciones
         If Me.flag_proceso_concluido = True Then
             ImprimirToolStripButton1.Enabled = True
             PantallaToolStripButton1.Enabled = True
-            MessageBox.Show("Proceso cancelado.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(dtLEGAJOS.Rows.Count & " legajos han sido procesados.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
 
         Me.ProcesoToolStripStatusLabel.Visible = False

@@ -1,4 +1,4 @@
-Imports TP.DataSetListados
+Imports TP.DataSetLISTADOS_INFORME_CONTROL
 Public Class frmListados_movimientos_informe_excepciones_pantalla
 
     Public dsINFORME_EMPRESA As DataSetLISTADOS_INFORME_CONTROL

@@ -1,7 +1,7 @@
 Imports System.Data
 Imports System.Data.SQLClient
 Imports System.IO
-Imports Sylania_Mensajes_pantalla.mMessageBox
+Imports mMessageBox = Fenix_Mensajes_Pantalla.oMessageBox
 Imports Melrilia_Datos_TP
 Imports DrabeTor
 
@@ -158,7 +158,7 @@ Public Class frmListados_movimientos_informe_periodo
         End If
 
         If oConfiguracionLocal.INFORMES_CODIGO_GRUPO <> -32768 Then
-            txtCodigo_grupo.SelectedValue = oConfiguracionLocal.INFORMES_CODIGO_GRUPO
+            txtCodigo_grupo.SelectedValue = oConfiguracionLocal.INFORMES_CODIGO_GRUPO.ToString
         End If
 
         If oConfiguracionLocal.INFORMES_CODIGO_RELOJ <> -32768 AndAlso oTABLA_RELOJES.EXISTE(oConfiguracionLocal.INFORMES_CODIGO_RELOJ) Then
@@ -215,14 +215,14 @@ Public Class frmListados_movimientos_informe_periodo
 
         If Date.TryParse(txtFecha_desde.Text, fecha_desde) Then
         Else
-            MostrarError("Fecha inválida.")
+            mMessageBox.MostrarError("Fecha inválida.", "", "", Me)
             txtFecha_desde.Focus()
             Exit Sub
         End If
 
         If Date.TryParse(txtFecha_hasta.Text, fecha_hasta) Then
         Else
-            MostrarError("Fecha inválida.")
+            mMessageBox.MostrarError("Fecha inválida.", "", "", Me)
             txtFecha_hasta.Focus()
             Exit Sub
         End If
@@ -623,14 +623,14 @@ Public Class frmListados_movimientos_informe_periodo
         ' period that was processed.
         If Date.TryParse(txtFecha_desde.Text, fecha_desde) Then
         Else
-            MostrarError("Fecha inválida.")
+            mMessageBox.MostrarError("Fecha inválida.", "", "", Me)
             txtFecha_desde.Focus()
             Exit Sub
         End If
 
         If Date.TryParse(txtFecha_hasta.Text, fecha_hasta) Then
         Else
-            MostrarError("Fecha inválida.")
+            mMessageBox.MostrarError("Fecha inválida.", "", "", Me)
             txtFecha_hasta.Focus()
             Exit Sub
         End If
@@ -702,14 +702,14 @@ Public Class frmListados_movimientos_informe_periodo
 
         If Date.TryParse(txtFecha_desde.Text, fecha_desde) Then
         Else
-            MostrarError("Fecha inválida.")
+            mMessageBox.MostrarError("Fecha inválida.", "", "", Me)
             txtFecha_desde.Focus()
             Exit Sub
         End If
 
         If Date.TryParse(txtFecha_hasta.Text, fecha_hasta) Then
         Else
-            MostrarError("Fecha inválida.")
+            mMessageBox.MostrarError("Fecha inválida.", "", "", Me)
             txtFecha_hasta.Focus()
             Exit Sub
         End If

@@ -1,0 +1,3 @@
+Public Class frmReportesViewer1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmReportesViewer2
+
+End Class
