@@ -33,7 +33,8 @@ Public Class frmArchivos_tabla_grupos_grabar
     End Sub
 
     Private Sub cmdGrabar_Click(sender As Object, e As EventArgs) Handles cmdGrabar.Click
-        If txtCodigo.Text.Trim = "" Then
+        ' The code is a number: the search filters compare it unquoted and the reports keep it as Int16.
+        If Not Short.TryParse(txtCodigo.Text, New Short) Then
             MessageBox.Show("Código inválido.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtCodigo.Focus()
         ElseIf txtDescripcion.Text.Trim = "" Then

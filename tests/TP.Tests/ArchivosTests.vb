@@ -134,11 +134,11 @@ Public Class ArchivosTests
     <Fact>
     Public Sub A2_alta_modificacion_y_baja_de_legajo()
         TestEnv.Sql("DELETE FROM TABLA_LEGAJOS WHERE LEGAJO = '9201'")
-        TestEnv.Sql("DELETE FROM TABLA_AREAS WHERE CODIGO = 'T2'") : TestEnv.Sql("DELETE FROM TABLA_GRUPOS WHERE CODIGO = 'T2'")
+        TestEnv.Sql("DELETE FROM TABLA_AREAS WHERE CODIGO = 'T2'") : TestEnv.Sql("DELETE FROM TABLA_GRUPOS WHERE CODIGO = '920'")
         TestEnv.Sql("DELETE FROM TABLA_RELOJES WHERE CODIGO = 82")
         Dim convenio As Integer
         Grabar(Sub(t)
-            oTABLA_AREAS.INSERT(t, "T2", "AREA A2") : oTABLA_GRUPOS.INSERT(t, "T2", "GRUPO A2")
+            oTABLA_AREAS.INSERT(t, "T2", "AREA A2") : oTABLA_GRUPOS.INSERT(t, "920", "GRUPO A2")
             oTABLA_RELOJES.INSERT(t, 82, "RELOJ A2", "", Integer.MinValue, mTipos.TiposRelojENUM.ZK)
             convenio = oTABLA_CONVENIOS.INSERT(t, "CONVENIO A2", 8, 2, 6, 0, mTipos.TiposHoraFinSemanaENUM.Normales)
         End Sub)
@@ -147,13 +147,13 @@ Public Class ArchivosTests
                 d.cmdGrabar.PerformClick()
                 d.txtLegajo.Text = "9201" : d.txtNombre.Text = "ZARATE DELTA"
                 d.txtTipo_sexo.SelectedValue = CByte(1) : d.txtCodigo_area.SelectedValue = "T2"
-                d.txtCodigo_grupo.SelectedValue = "T2" : d.txtCodigo_reloj.SelectedValue = CShort(82)
+                d.txtCodigo_grupo.SelectedValue = "920" : d.txtCodigo_reloj.SelectedValue = CShort(82)
                 d.txtCodigo_convenio.SelectedValue = CShort(convenio)
                 d.cmdGrabar.PerformClick()
             End Sub)
             Ui.Click(f.NuevoToolStripButton)
             Assert.Equal("Número de legajo inválido.", Ui.Messages(0))
-            Assert.Equal("T2", TestEnv.Scalar("SELECT CODIGO_GRUPO FROM TABLA_LEGAJOS WHERE LEGAJO = '9201'"))
+            Assert.Equal("920", TestEnv.Scalar("SELECT CODIGO_GRUPO FROM TABLA_LEGAJOS WHERE LEGAJO = '9201'"))
 
             Seleccionar(f.dg, "dgcLegajo", "9201")
             Dialogo(Of frmArchivos_tabla_legajos_grabar)(Sub(d)
@@ -174,10 +174,10 @@ Public Class ArchivosTests
     <Fact>
     Public Sub A3_importa_legajos_de_archivo_de_ancho_fijo()
         TestEnv.Sql("DELETE FROM TABLA_LEGAJOS WHERE LEGAJO IN ('9301', '9302')")
-        TestEnv.Sql("DELETE FROM TABLA_GRUPOS WHERE CODIGO = 'T3'")
-        Grabar(Sub(t) oTABLA_GRUPOS.INSERT(t, "T3", "GRUPO A3"))
+        TestEnv.Sql("DELETE FROM TABLA_GRUPOS WHERE CODIGO = '930'")
+        Grabar(Sub(t) oTABLA_GRUPOS.INSERT(t, "930", "GRUPO A3"))
         Dim archivo As String = Path.Combine(TestEnv.Carpeta, "legajos.txt")
-        File.WriteAllLines(archivo, {"9301".PadRight(12) & "ZARATE IMPORTADO".PadRight(50) & "20111222".PadRight(11) & "1" & "T3".PadRight(10),
+        File.WriteAllLines(archivo, {"9301".PadRight(12) & "ZARATE IMPORTADO".PadRight(50) & "20111222".PadRight(11) & "1" & "930".PadRight(10),
                                      "RENGLON CORTO",
                                      "9302".PadRight(12) & "YBARRA IMPORTADA".PadRight(50) & "27333444".PadRight(11) & "2" & "NOEXISTE".PadRight(10)})
         Using f = Abrir(Of frmArchivos_tabla_legajos)()
@@ -192,7 +192,7 @@ Public Class ArchivosTests
             Assert.Contains("Ignorar y continuar?", Ui.Messages(0))
             Assert.Equal("Desea agregar 2 registros?", Ui.Messages(1))
             Dim dt = TestEnv.Table("SELECT LEGAJO, NOMBRE, NUMERO_DOCUMENTO, TIPO_SEXO, CODIGO_GRUPO FROM TABLA_LEGAJOS WHERE LEGAJO IN ('9301', '9302') ORDER BY LEGAJO")
-            Assert.Equal({"9301", "ZARATE IMPORTADO", "20111222", "1", "T3"}, dt.Rows(0).ItemArray.Select(Function(x) x.ToString))
+            Assert.Equal({"9301", "ZARATE IMPORTADO", "20111222", "1", "930"}, dt.Rows(0).ItemArray.Select(Function(x) x.ToString))
             Assert.Equal({"9302", "YBARRA IMPORTADA", "27333444", "2", ""}, dt.Rows(1).ItemArray.Select(Function(x) x.ToString))
         End Using
     End Sub
@@ -353,28 +353,28 @@ Public Class ArchivosTests
 
     <Fact>
     Public Sub A10_grupos_alta_modificacion_y_baja()
-        TestEnv.Sql("DELETE FROM TABLA_GRUPOS WHERE CODIGO = 'T10'")
+        TestEnv.Sql("DELETE FROM TABLA_GRUPOS WHERE CODIGO = '910'")
         Using f = Abrir(Of frmArchivos_tabla_grupos)()
             Dialogo(Of frmArchivos_tabla_grupos_grabar)(Sub(d)
-                d.txtCodigo.Text = "T10"
+                d.txtCodigo.Text = "T10" : d.txtDescripcion.Text = "PLANTA"
                 d.cmdGrabar.PerformClick()
-                d.txtDescripcion.Text = "PLANTA"
+                d.txtCodigo.Text = "910"
                 d.cmdGrabar.PerformClick()
             End Sub)
             Ui.Click(f.NuevoToolStripButton)
-            Assert.Equal("Falta la descripción.", Ui.Messages(0))
-            Seleccionar(f.dg, "dgcCodigo", "T10")
+            Assert.Equal("Código inválido.", Ui.Messages(0))
+            Seleccionar(f.dg, "dgcCodigo", "910")
             Dialogo(Of frmArchivos_tabla_grupos_grabar)(Sub(d)
                 d.txtDescripcion.Text = "PLANTA NORTE"
                 d.cmdGrabar.PerformClick()
             End Sub)
             Ui.Click(f.ModificarToolStripButton)
-            Assert.Equal("PLANTA NORTE", TestEnv.Scalar("SELECT DESCRIPCION FROM TABLA_GRUPOS WHERE CODIGO = 'T10'"))
-            Seleccionar(f.dg, "dgcCodigo", "T10")
+            Assert.Equal("PLANTA NORTE", TestEnv.Scalar("SELECT DESCRIPCION FROM TABLA_GRUPOS WHERE CODIGO = '910'"))
+            Seleccionar(f.dg, "dgcCodigo", "910")
             Ui.Answer(DialogResult.Yes)
             Ui.Click(f.BorrarToolStripButton)
-            Assert.DoesNotContain("T10", Valores(f.dg, "dgcCodigo"))
-            Assert.Equal(0, TestEnv.Scalar("SELECT COUNT(*) FROM TABLA_GRUPOS WHERE CODIGO = 'T10'"))
+            Assert.DoesNotContain("910", Valores(f.dg, "dgcCodigo"))
+            Assert.Equal(0, TestEnv.Scalar("SELECT COUNT(*) FROM TABLA_GRUPOS WHERE CODIGO = '910'"))
         End Using
     End Sub
 

@@ -21,8 +21,8 @@ Public Class DatosMovimientosTests
             TestEnv.Sql("DELETE FROM " & t & " WHERE LEGAJO = @L", "@L", LEG)
         Next
         TestEnv.Sql("DELETE FROM MOVIMIENTOS_FERIADOS WHERE FECHA = '20990501'")
-        TestEnv.Sql("DELETE FROM TABLA_AREAS WHERE CODIGO = 'T9'")
-        TestEnv.Sql("DELETE FROM TABLA_GRUPOS WHERE CODIGO = 'T9'")
+        TestEnv.Sql("DELETE FROM TABLA_AREAS WHERE CODIGO = '990'")
+        TestEnv.Sql("DELETE FROM TABLA_GRUPOS WHERE CODIGO = '990'")
         TestEnv.Sql("DELETE FROM TABLA_LICENCIAS WHERE CODIGO = 9901")
         TestEnv.Sql("DELETE FROM TABLA_RELOJES WHERE CODIGO = 9901")
     End Sub
@@ -148,18 +148,18 @@ Public Class DatosMovimientosTests
 
     <Fact>
     Public Sub Areas_y_grupos_alta_modificacion_y_borrado()
-        Grabar(Sub(tr) oTABLA_AREAS.INSERT(tr, "T9", "AREA"))
-        Grabar(Sub(tr) oTABLA_AREAS.UPDATE(tr, "T9", "AREA 2"))
-        Assert.Equal("AREA 2", CStr(TestEnv.Table(oTABLA_AREAS.CADENA_SELECT & " WHERE CODIGO = @CODIGO", "@CODIGO", "T9").Rows(0)("DESCRIPCION")))
-        Grabar(Sub(tr) oTABLA_AREAS.DELETE(tr, "T9"))
-        Assert.False(oTABLA_AREAS.EXISTE("T9"))
+        Grabar(Sub(tr) oTABLA_AREAS.INSERT(tr, "990", "AREA"))
+        Grabar(Sub(tr) oTABLA_AREAS.UPDATE(tr, "990", "AREA 2"))
+        Assert.Equal("AREA 2", CStr(TestEnv.Table(oTABLA_AREAS.CADENA_SELECT & " WHERE CODIGO = @CODIGO", "@CODIGO", "990").Rows(0)("DESCRIPCION")))
+        Grabar(Sub(tr) oTABLA_AREAS.DELETE(tr, "990"))
+        Assert.False(oTABLA_AREAS.EXISTE("990"))
 
-        Grabar(Sub(tr) oTABLA_GRUPOS.INSERT(tr, "T9", "GRUPO"))
-        Assert.True(oTABLA_GRUPOS.EXISTE("T9"))
-        Grabar(Sub(tr) oTABLA_GRUPOS.UPDATE(tr, "T9", "GRUPO 2"))
-        Assert.Equal("GRUPO 2", CStr(TestEnv.Table(oTABLA_GRUPOS.CADENA_SELECT & " WHERE CODIGO = @CODIGO", "@CODIGO", "T9").Rows(0)("DESCRIPCION")))
-        Grabar(Sub(tr) oTABLA_GRUPOS.DELETE(tr, "T9"))
-        Assert.False(oTABLA_GRUPOS.EXISTE("T9"))
+        Grabar(Sub(tr) oTABLA_GRUPOS.INSERT(tr, "990", "GRUPO"))
+        Assert.True(oTABLA_GRUPOS.EXISTE("990"))
+        Grabar(Sub(tr) oTABLA_GRUPOS.UPDATE(tr, "990", "GRUPO 2"))
+        Assert.Equal("GRUPO 2", CStr(TestEnv.Table(oTABLA_GRUPOS.CADENA_SELECT & " WHERE CODIGO = @CODIGO", "@CODIGO", "990").Rows(0)("DESCRIPCION")))
+        Grabar(Sub(tr) oTABLA_GRUPOS.DELETE(tr, "990"))
+        Assert.False(oTABLA_GRUPOS.EXISTE("990"))
     End Sub
 
     <Fact>

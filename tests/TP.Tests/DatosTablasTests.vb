@@ -24,8 +24,8 @@ Public Class DatosTablasTests
         For Each t In {"TABLA_HORARIOS", "TABLA_CONVENIOS"}
             TestEnv.Sql("DELETE FROM " & t & " WHERE DESCRIPCION = @D", "@D", DESC)
         Next
-        TestEnv.Sql("DELETE FROM TABLA_AREAS WHERE CODIGO = 'J9'")
-        TestEnv.Sql("DELETE FROM TABLA_GRUPOS WHERE CODIGO = 'J9'")
+        TestEnv.Sql("DELETE FROM TABLA_AREAS WHERE CODIGO = '991'")
+        TestEnv.Sql("DELETE FROM TABLA_GRUPOS WHERE CODIGO = '991'")
         TestEnv.Sql("DELETE FROM TABLA_RELOJES WHERE CODIGO = 9911")
     End Sub
 
@@ -40,13 +40,13 @@ Public Class DatosTablasTests
 
     <Fact>
     Public Sub Legajos_alta_lectura_con_joins_modificacion_y_borrado()
-        TestEnv.Sql("INSERT INTO TABLA_AREAS (CODIGO, DESCRIPCION) VALUES ('J9', 'AREA J9')")
-        TestEnv.Sql("INSERT INTO TABLA_GRUPOS (CODIGO, DESCRIPCION) VALUES ('J9', 'GRUPO J9')")
+        TestEnv.Sql("INSERT INTO TABLA_AREAS (CODIGO, DESCRIPCION) VALUES ('991', 'AREA J9')")
+        TestEnv.Sql("INSERT INTO TABLA_GRUPOS (CODIGO, DESCRIPCION) VALUES ('991', 'GRUPO J9')")
         TestEnv.Sql("INSERT INTO TABLA_RELOJES (CODIGO, DESCRIPCION) VALUES (9911, 'RELOJ J9')")
         Dim conv As Short
         Grabar(Sub(tr)
                    conv = CShort(oTABLA_CONVENIOS.INSERT(tr, DESC, 8, 2, 4, 0, mTipos.TiposHoraFinSemanaENUM.Normales))
-                   oTABLA_LEGAJOS.INSERT(tr, LEG, "LEGAJO TABLAS", "20123456", mTipos.TiposSexoENUM.Femenino, True, "J9", "J9", 9911, mTipos.TiposHorarioENUM.Flexible, conv, False, "OBS", True)
+                   oTABLA_LEGAJOS.INSERT(tr, LEG, "LEGAJO TABLAS", "20123456", mTipos.TiposSexoENUM.Femenino, True, "991", "991", 9911, mTipos.TiposHorarioENUM.Flexible, conv, False, "OBS", True)
                End Sub)
         Assert.True(oTABLA_LEGAJOS.EXISTE(LEG))
         Assert.False(oTABLA_LEGAJOS.EXISTE("990199"))
@@ -62,7 +62,7 @@ Public Class DatosTablasTests
         Assert.False(oTABLA_LEGAJOS.EXPORTAR_NOVEDADES(LEG))
 
         ' Sin reloj (NULL_I) queda NULL; sin grupo la descripción es vacía. Filtro sin calificar, como la búsqueda.
-        Grabar(Sub(tr) oTABLA_LEGAJOS.UPDATE(tr, LEG, "LEGAJO TABLAS 2", "20123456", mTipos.TiposSexoENUM.Femenino, False, "J9", "", NULL_I, mTipos.TiposHorarioENUM.Fijo, conv, True, "", True))
+        Grabar(Sub(tr) oTABLA_LEGAJOS.UPDATE(tr, LEG, "LEGAJO TABLAS 2", "20123456", mTipos.TiposSexoENUM.Femenino, False, "991", "", NULL_I, mTipos.TiposHorarioENUM.Fijo, conv, True, "", True))
         r = TestEnv.Table(oTABLA_LEGAJOS.SQL & " WHERE ACTIVO = 1 AND TIPO_SEXO = 2 AND TABLA_LEGAJOS.LEGAJO = " & LEG & " ORDER BY NOMBRE").Rows(0)
         Assert.Equal("LEGAJO TABLAS 2", r("NOMBRE"))
         Assert.Equal(DBNull.Value, r("CODIGO_RELOJ"))
