@@ -11,7 +11,7 @@ trap 'bash scripts/services.sh stop' EXIT
 bash scripts/create-database.sh
 xunit=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 set +e
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$xunit" tests/TP.Tests/bin/Debug/net48/TP.Tests.dll -noshadow -parallel none -xml .run/tests.xml "$@"
+xvfb-run -a -s "-screen 0 1280x1024x24" mono "$xunit" tests/TP.Tests/bin/Debug/net48/TP.Tests.dll -noshadow -noappdomain -parallel none -xml .run/tests.xml "$@"
 rc=$?
 set -e
 python3 - <<'PY'

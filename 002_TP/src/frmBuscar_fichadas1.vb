@@ -178,9 +178,9 @@ Public Class frmBuscar_fichadas1
         End If
 
         cancelado = False
-        ' Hide rather than Close keeps the form alive, so the caller can read cancelado and WHERE
+        ' Closing a modal dialog does not dispose it, so the caller can read cancelado and WHERE
         ' once the dialog returns.
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub cmdBuscar_legajo_Click(sender As Object, e As EventArgs) Handles cmdBuscar_legajo.Click
@@ -194,7 +194,7 @@ Public Class frmBuscar_fichadas1
 
     Private Sub cmdCancelar_Click(sender As Object, e As EventArgs) Handles cmdCancelar.Click
         cancelado = True
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub txtFecha_desde_KeyPress1(sender As Object, e As KeyPressEventArgs) Handles txtFecha_desde.KeyPress
@@ -226,15 +226,15 @@ Public Class frmBuscar_fichadas1
     End Sub
 
     Private Sub txtTipo_registro_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTipo_registro.KeyPress
-        KeyPressed(e)
+        KeyPressed(e, Melrilia_Datos_TP.mTipos.KeyPressedEnum.DATO_LISTA)
     End Sub
 
     Private Sub txtCodigo_reloj_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCodigo_reloj.KeyPress
-        KeyPressed(e)
+        KeyPressed(e, Melrilia_Datos_TP.mTipos.KeyPressedEnum.DATO_LISTA)
     End Sub
 
     Private Sub txtTipo_forma_calculo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTipo_forma_calculo.KeyPress
-        KeyPressed(e)
+        KeyPressed(e, Melrilia_Datos_TP.mTipos.KeyPressedEnum.DATO_LISTA)
     End Sub
 
 End Class

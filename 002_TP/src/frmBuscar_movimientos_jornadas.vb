@@ -50,19 +50,19 @@ Public Class frmBuscar_movimientos_jornadas
 
         ' yyyyMMdd gives the same filter text whatever the user's locale.
         If IsDate(Me.txtFecha_desde.Text) Then
-            where &= " AND JORNADAS_MANUAL.FECHA >= '" & DateTime.Parse(Me.txtFecha_desde.Text).ToString("yyyyMMdd") & "'"
+            where &= " AND MOVIMIENTOS_JORNADAS.FECHA >= '" & DateTime.Parse(Me.txtFecha_desde.Text).ToString("yyyyMMdd") & "'"
         End If
 
         If IsDate(Me.txtFecha_hasta.Text) Then
-            where &= " AND JORNADAS_MANUAL.FECHA <= '" & DateTime.Parse(Me.txtFecha_hasta.Text).ToString("yyyyMMdd") & "'"
+            where &= " AND MOVIMIENTOS_JORNADAS.FECHA <= '" & DateTime.Parse(Me.txtFecha_hasta.Text).ToString("yyyyMMdd") & "'"
         End If
 
         ' A number is kept here only when the check above parsed it, so it goes in without quotes.
-        If Me.txtNumero_legajo.Text <> "" Then where &= " AND JORNADAS_MANUAL.LEGAJO = " & legajo.ToString()
+        If Me.txtNumero_legajo.Text <> "" Then where &= " AND MOVIMIENTOS_JORNADAS.LEGAJO = " & legajo.ToString()
 
         If where <> "" Then
             ' Every clause starts with " AND ", so dropping five characters removes only the first
-            ' one, e.g. " AND JORNADAS_MANUAL.LEGAJO = 12" becomes "JORNADAS_MANUAL.LEGAJO = 12".
+            ' one, e.g. " AND MOVIMIENTOS_JORNADAS.LEGAJO = 12" becomes "MOVIMIENTOS_JORNADAS.LEGAJO = 12".
             where = where.Substring(5)
         Else
             ' With no criteria the caller gets this constant, never an empty string.
@@ -70,8 +70,8 @@ Public Class frmBuscar_movimientos_jornadas
         End If
 
         cancelado = False
-        ' Hiding keeps the form alive so the caller can still read cancelado and where.
-        Me.Hide()
+        ' Closing a modal dialog keeps the form alive, so the caller can still read cancelado and where.
+        Me.Close()
     End Sub
     Private Sub cmdBuscar_legajo_Click(sender As Object, e As EventArgs) Handles cmdBuscar_legajo.Click
         Dim resp As String = BuscarLegajoFacil()
@@ -88,7 +88,7 @@ Public Class frmBuscar_movimientos_jornadas
 
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
         cancelado = True
-        Me.Hide()
+        Me.Close()
     End Sub
     Private Sub txtFecha_desde_KeyPress1(sender As Object, e As KeyPressEventArgs) Handles txtFecha_desde.KeyPress
         Call KeyPressed(e, Melrilia_Datos_TP.mTipos.KeyPressedEnum.numeros)

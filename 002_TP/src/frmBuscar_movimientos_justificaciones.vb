@@ -93,13 +93,13 @@ Public Class frmBuscar_movimientos_justificaciones
         End If
 
         CANCELADO = False
-        ' Hide instead of Close so the instance and its public fields remain available.
-        Me.Hide()
+        ' A modal dialog is not disposed by Close, so the instance and its public fields remain available.
+        Me.Close()
 
     End Sub
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
         CANCELADO = True
-        Me.Hide()
+        Me.Close()
     End Sub
     Private Sub txtFecha_hasta_desde_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         KeyPressed(e, KeyPressedEnum.DateEnum)

@@ -153,14 +153,14 @@ Public Class frmBuscar_movimientos_licencias
         End If
 
         CANCELADO = False
-        Me.Hide()
+        Me.Close()
 
     End Sub
 
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
 
         CANCELADO = True
-        Me.Hide()
+        Me.Close()
 
     End Sub
 

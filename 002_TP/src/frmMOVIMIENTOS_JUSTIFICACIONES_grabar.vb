@@ -112,8 +112,8 @@ Public Class frmMovimientos_justificaciones_grabar
         End If
 
         CANCELADO = False
-        ' Hide instead of Close leaves the fields readable by the caller after ShowDialog returns.
-        Me.Hide()
+        ' A modal dialog is not disposed by Close, so the fields stay readable by the caller after ShowDialog returns.
+        Me.Close()
 
     End Sub
 

@@ -159,7 +159,7 @@ Public Class frmMovimientos_feriados
         If frm.CANCELADO = False Then
             ' The old row is dropped before the edited one is read back, so the grid does not show
             ' it twice.
-            dg.Rows.Remove(dg.CurrentRow)
+            bsRegistros.RemoveCurrent()
             Using sqlconn As New SqlClient.SqlConnection(CADENA_CONEXION_SQLSERVER)
                 sqlconn.Open()
 
@@ -200,7 +200,7 @@ Public Class frmMovimientos_feriados
 
             ' The grid row is removed only after Commit, so a DELETE that throws leaves the
             ' holiday listed.
-            dg.Rows.Remove(dg.CurrentRow)
+            bsRegistros.RemoveCurrent()
 
             MessageBox.Show("El registro ha sido borrado.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If

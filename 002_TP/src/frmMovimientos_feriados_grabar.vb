@@ -56,6 +56,6 @@ Public Class frmMovimientos_feriados_grabar
         ' CANCELADO stays True if the dialog closes through Cancel or Esc, so the caller can tell
         ' a confirmed entry apart.
         CANCELADO = False
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class

@@ -247,7 +247,7 @@ Public Class frmMovimientos_fichadas
                 vTRANS.Commit()
 
                 For Each vROW As DataGridViewRow In Me.dg.SelectedRows
-                    Me.dg.Rows.Remove(vROW)
+                    bsRegistros.Remove(vROW.DataBoundItem)
                 Next
 
             End Using
@@ -725,7 +725,7 @@ Public Class frmMovimientos_fichadas
 
             If .CANCELADO = False Then
 
-                Me.dg.Rows.Remove(Me.dg.CurrentRow)
+                bsRegistros.RemoveCurrent()
 
                 f = Date.Parse(.txtFecha.Text.Substring(0, 10))
                 h = TimeSpan.Parse(.txtFecha.Text.Substring(11, 8))
@@ -1652,7 +1652,7 @@ Public Class frmMovimientos_fichadas
                                 Throw New Exception("Fecha y hora inválida: " & sFECHA_HORA_STRING)
                             End If
 
-                            If vFECHA_HORA >= vFecha_desde AndAlso vFECHA_HORA <= vFecha_hasta Then
+                            If vFECHA_HORA >= vFecha_desde AndAlso vFECHA_HORA.Date <= vFecha_hasta Then
                                 vRENGLONES += 1
 
                                 dsFICHADAD.FICHADAS.AddFICHADASRow(dsFICHADAD.FICHADAS.NewFICHADASRow)

@@ -30,12 +30,12 @@ Public Class frmMovimientos_fichadas_masivas_legajos
             Me.dg.EndEdit()
         End If
         Me.CANCELADO = False
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub cmdCancelar_Click(sender As System.Object, e As System.EventArgs) Handles cmdCancelar.Click
         Me.CANCELADO = True
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub dg_KeyDown(sender As Object, e As KeyEventArgs)

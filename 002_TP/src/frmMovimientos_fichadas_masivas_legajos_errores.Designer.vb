@@ -159,7 +159,7 @@ Partial Class frmMovimientos_fichadas_masivas_legajos_errores
         '
         'Column1
         '
-        Me.Column1.DataPropertyName = "DESCRIPCION_TIPO_FICHADA"
+        Me.Column1.DataPropertyName = "DESCRIPCION_TIPO_REGISTRO_FICHADA"
         Me.Column1.HeaderText = "TIPO FICHADA"
         Me.Column1.Name = "Column1"
         Me.Column1.ReadOnly = True

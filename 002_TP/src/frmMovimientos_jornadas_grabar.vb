@@ -51,13 +51,13 @@ Public Class frmMovimientos_jornadas_grabar
         ' Set only after every check has passed. The default True covers Cancelar, ESC (the
         ' CancelButton) and closing the window.
         CANCELADO = False
-        ' Hidden rather than closed so the caller can still read CANCELADO and the entered fields.
-        Me.Hide()
+        ' A modal dialog is not disposed by Close, so the caller can still read CANCELADO and the entered fields.
+        Me.Close()
     End Sub
 
     Private Sub cmdCancelar_Click(sender As System.Object, e As System.EventArgs) Handles cmdCancelar.Click
         CANCELADO = True
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub txtHoras_minimas_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)

@@ -126,12 +126,12 @@ Public Class frmMovimientos_justificaciones
                                                         CInt(row.Cells("dgcRegistro").Value))
                 Next
                 For Each row As DataGridViewRow In dg.SelectedRows
-                    dg.Rows.Remove(row)
+                    bsRegistros.Remove(row.DataBoundItem)
                 Next
             Else
                 oMOVIMIENTOS_JUSTIFICACIONES.DELETE(oTrans,
                                                     xREGISTRO)
-                dg.Rows.Remove(dg.CurrentRow)
+                bsRegistros.RemoveCurrent()
             End If
 
             oTrans.Commit()
@@ -157,7 +157,7 @@ Public Class frmMovimientos_justificaciones
 
             If Not frm.CANCELADO Then
 
-                dg.Rows.Remove(dg.CurrentRow)
+                bsRegistros.RemoveCurrent()
 
                 Using oConexion As SqlConnection = New SqlConnection(CADENA_CONEXION_SQLSERVER)
 

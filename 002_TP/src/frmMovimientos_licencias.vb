@@ -114,11 +114,11 @@ Public Class frmMovimientos_licencias
                 Next
 
                 For Each dr As DataGridViewRow In dg.SelectedRows
-                    dg.Rows.Remove(dr)
+                    bsRegistros.Remove(dr.DataBoundItem)
                 Next
             Else
                 oMOVIMIENTOS_LICENCIAS.DELETE(tr, registro)
-                dg.Rows.Remove(dg.CurrentRow)
+                bsRegistros.RemoveCurrent()
             End If
 
             tr.Commit()
@@ -146,7 +146,7 @@ Public Class frmMovimientos_licencias
 
             If Not .CANCELADO Then
 
-                dg.Rows.Remove(dg.CurrentRow)
+                bsRegistros.RemoveCurrent()
 
                 Using cn As New SqlConnection(CADENA_CONEXION_SQLSERVER)
 

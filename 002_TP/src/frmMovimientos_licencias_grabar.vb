@@ -69,9 +69,9 @@ Public Class frmMovimientos_licencias_grabar
         End If
 
         CANCELADO = False
-        ' Hide rather than Close keeps the form and its fields alive, so the caller can read
-        ' CANCELADO and the entered values once the dialog returns.
-        Me.Hide()
+        ' A modal dialog is not disposed by Close, so the caller can read CANCELADO and the
+        ' entered values once the dialog returns.
+        Me.Close()
 
     End Sub
 
@@ -97,7 +97,7 @@ Public Class frmMovimientos_licencias_grabar
         txtDescripcion_licencia.Text = ""
         Dim CODIGO_LICENCIA As Short
         If Short.TryParse(txtCodigo_licencia.Text, CODIGO_LICENCIA) Then
-            txtDescripcion_licencia.Text = Melrilia_Datos_TP.oTABLA_LICENCIAS.get_SELECT_DESCRIPCION(CODIGO_LICENCIA)
+            txtDescripcion_licencia.Text = Melrilia_Datos_TP.oTABLA_LICENCIAS.SELECT_DESCRIPCION(CODIGO_LICENCIA)
         End If
     End Sub
 
@@ -107,7 +107,7 @@ Public Class frmMovimientos_licencias_grabar
         ' A result of 0 means no code was picked, and the fields stay as they were.
         If VALOR Then
             txtCodigo_licencia.Text = VALOR.ToString()
-            txtDescripcion_licencia.Text = Melrilia_Datos_TP.oTABLA_LICENCIAS.get_SELECT_DESCRIPCION(VALOR)
+            txtDescripcion_licencia.Text = Melrilia_Datos_TP.oTABLA_LICENCIAS.SELECT_DESCRIPCION(VALOR)
         End If
 
     End Sub
@@ -131,7 +131,7 @@ Public Class frmMovimientos_licencias_grabar
                     txtCodigo_licencia.Text = oDR("CODIGO_LICENCIA").ToString
                     ' Set directly because loading the text does not raise LostFocus on the code
                     ' field.
-                    txtDescripcion_licencia.Text = Melrilia_Datos_TP.oTABLA_LICENCIAS.get_SELECT_DESCRIPCION(CType(oDR("CODIGO_LICENCIA"), Short))
+                    txtDescripcion_licencia.Text = Melrilia_Datos_TP.oTABLA_LICENCIAS.SELECT_DESCRIPCION(CType(oDR("CODIGO_LICENCIA"), Short))
                     oDR.Close()
                 End Using
             End Using

@@ -295,7 +295,7 @@ Partial Class frmMovimientos_registro_manula_jornadas
         '
         'Column21
         '
-        Me.Column21.DataPropertyName = "HORAS_NORMALES"
+        Me.Column21.DataPropertyName = "HORAS_N"
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle3.Format = "N2"
         DataGridViewCellStyle3.NullValue = Nothing
@@ -306,7 +306,7 @@ Partial Class frmMovimientos_registro_manula_jornadas
         '
         'Column18
         '
-        Me.Column18.DataPropertyName = "HORAS_SIMPLES"
+        Me.Column18.DataPropertyName = "HORAS_S"
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle4.Format = "N2"
         DataGridViewCellStyle4.NullValue = Nothing
@@ -339,7 +339,7 @@ Partial Class frmMovimientos_registro_manula_jornadas
         '
         'Column2
         '
-        Me.Column2.DataPropertyName = "COMENTARIOS"
+        Me.Column2.DataPropertyName = "OBSERVACIONES"
         Me.Column2.HeaderText = "COMENTARIOS"
         Me.Column2.Name = "Column2"
         Me.Column2.ReadOnly = True

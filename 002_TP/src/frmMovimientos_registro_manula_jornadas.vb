@@ -118,8 +118,8 @@ Public Class frmMovimientos_registro_manula_jornadas
                 frm.txtLegajo.Text = dr("LEGAJO").ToString
                 frm.txtFecha.Text = Format(dr("FECHA"), "dd/MM/yyyy")
                 frm.txtDescripcion.Text = dr("DESCRIPCION_HORARIO").ToString
-                frm.txtHoras_normales.Text = dr("HORAS_NORMALES").ToString
-                frm.txtHoras_simples.Text = dr("HORAS_SIMPLES").ToString
+                frm.txtHoras_normales.Text = dr("HORAS_N").ToString
+                frm.txtHoras_simples.Text = dr("HORAS_S").ToString
                 frm.txtHoras_50.Text = dr("HORAS_50").ToString
                 frm.txtHoras_100.Text = dr("HORAS_100").ToString
                 frm.txtObservaciones.Text = dr("OBSERVACIONES").ToString
@@ -142,7 +142,7 @@ Public Class frmMovimientos_registro_manula_jornadas
         End If
 
 
-        dg.Rows.Remove(dg.CurrentRow)
+        bsRegistros.RemoveCurrent()
 
         'actualiza en db
 
@@ -216,7 +216,7 @@ Public Class frmMovimientos_registro_manula_jornadas
         End Using
 
         For Each dr As DataGridViewRow In l
-            dg.Rows.Remove(dr)
+            bsRegistros.Remove(dr.DataBoundItem)
         Next
 
         MessageBox.Show("Los registros han sido borrados.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Information)
