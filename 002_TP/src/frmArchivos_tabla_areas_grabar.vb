@@ -16,7 +16,7 @@ Public Class frmArchivos_tabla_areas_grabar
             txtCodigo.Enabled = False
             Using cn As New SqlClient.SqlConnection(CADENA_CONEXION_SQLSERVER)
                 cn.Open()
-                Using cmd As New SqlClient.SqlCommand(oTABLA_AREAS.CADENA_SELECT & " WHERE CODIGO = @CODIGO", cn)
+                Using cmd As New SqlClient.SqlCommand(CADENA_SELECT & " WHERE CODIGO = @CODIGO", cn)
                     cmd.Parameters.AddWithValue("@CODIGO", PARAMETRO_CODIGO)
                     Using rs As SqlClient.SqlDataReader = cmd.ExecuteReader
                         rs.Read()
@@ -33,13 +33,13 @@ Public Class frmArchivos_tabla_areas_grabar
     End Sub
 
     Private Sub cmdGrabar_Click(sender As Object, e As EventArgs) Handles cmdGrabar.Click
-        If txtCodigo.Text.Trim = "" Then
+        If Not CodigoValido() Then
             MessageBox.Show("Código inválido.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtCodigo.Focus()
         ElseIf txtDescripcion.Text.Trim = "" Then
             MessageBox.Show("Falta la descripción.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtDescripcion.Focus()
-        ElseIf PARAMETRO_CODIGO = "" AndAlso oTABLA_AREAS.EXISTE(txtCodigo.Text) Then
+        ElseIf PARAMETRO_CODIGO = "" AndAlso EXISTE(txtCodigo.Text) Then
             MessageBox.Show("Registro existente.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtCodigo.Focus()
         Else
@@ -47,6 +47,17 @@ Public Class frmArchivos_tabla_areas_grabar
             Me.Close()
         End If
     End Sub
+
+    ' The group dialog (frmArchivos_tabla_grupos_grabar) is this same form over TABLA_GRUPOS.
+    Protected Overridable ReadOnly Property CADENA_SELECT As String = oTABLA_AREAS.CADENA_SELECT
+
+    Protected Overridable Function EXISTE(ByVal codigo As String) As Boolean
+        Return oTABLA_AREAS.EXISTE(codigo)
+    End Function
+
+    Protected Overridable Function CodigoValido() As Boolean
+        Return txtCodigo.Text.Trim <> ""
+    End Function
 
     Private Sub txtCodigo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCodigo.KeyPress, txtDescripcion.KeyPress
         KeyPressed(e, mTipos.KeyPressedEnum.KEY_TEXTOS)

@@ -1,56 +1,28 @@
 Imports Melrilia_Datos_TP
 
+''' <summary>
+''' The area dialog over TABLA_GRUPOS: CANCELADO, PARAMETRO_CODIGO, txtCodigo and txtDescripcion as there.
+''' </summary>
 Public Class frmArchivos_tabla_grupos_grabar
+    Inherits frmArchivos_tabla_areas_grabar
 
-    ''' <summary>
-    ''' Stays True unless Grabar passes its checks; the caller then writes the record.
-    ''' </summary>
-    Public CANCELADO As Boolean = True
-    ''' <summary>
-    ''' Empty means a new group. Otherwise the code of the group to modify, which Load reads and locks.
-    ''' </summary>
-    Public PARAMETRO_CODIGO As String = ""
-
-    Private Sub frmArchivos_tabla_grupos_grabar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If PARAMETRO_CODIGO <> "" Then
-            txtCodigo.Enabled = False
-            Using cn As New SqlClient.SqlConnection(CADENA_CONEXION_SQLSERVER)
-                cn.Open()
-                Using cmd As New SqlClient.SqlCommand(oTABLA_GRUPOS.CADENA_SELECT & " WHERE CODIGO = @CODIGO", cn)
-                    cmd.Parameters.AddWithValue("@CODIGO", PARAMETRO_CODIGO)
-                    Using rs As SqlClient.SqlDataReader = cmd.ExecuteReader
-                        rs.Read()
-                        txtCodigo.Text = rs("CODIGO").ToString
-                        txtDescripcion.Text = rs("DESCRIPCION").ToString
-                    End Using
-                End Using
-            End Using
-        End If
+    Public Sub New()
+        MyBase.New()
+        Me.Name = "frmArchivos_tabla_grupos_grabar"
+        Me.Text = "Grupo"
+        Me.Label3.Text = "Grupo"
+        Me.Label4.Text = "Ingrese el código y la descripción del grupo."
     End Sub
 
-    Private Sub frmArchivos_tabla_grupos_grabar_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
-        If e.KeyCode = Keys.F12 Then cmdGrabar_Click(sender, e)
-    End Sub
+    Protected Overrides ReadOnly Property CADENA_SELECT As String = oTABLA_GRUPOS.CADENA_SELECT
 
-    Private Sub cmdGrabar_Click(sender As Object, e As EventArgs) Handles cmdGrabar.Click
-        ' The code is a number: the search filters compare it unquoted and the reports keep it as Int16.
-        If Not Short.TryParse(txtCodigo.Text, New Short) Then
-            MessageBox.Show("Código inválido.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            txtCodigo.Focus()
-        ElseIf txtDescripcion.Text.Trim = "" Then
-            MessageBox.Show("Falta la descripción.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            txtDescripcion.Focus()
-        ElseIf PARAMETRO_CODIGO = "" AndAlso oTABLA_GRUPOS.EXISTE(txtCodigo.Text) Then
-            MessageBox.Show("Registro existente.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            txtCodigo.Focus()
-        Else
-            CANCELADO = False
-            Me.Close()
-        End If
-    End Sub
+    Protected Overrides Function EXISTE(ByVal codigo As String) As Boolean
+        Return oTABLA_GRUPOS.EXISTE(codigo)
+    End Function
 
-    Private Sub txtCodigo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCodigo.KeyPress, txtDescripcion.KeyPress
-        KeyPressed(e, mTipos.KeyPressedEnum.KEY_TEXTOS)
-    End Sub
+    ' The code is a number: the search filters compare it unquoted and the reports keep it as Int16.
+    Protected Overrides Function CodigoValido() As Boolean
+        Return Short.TryParse(txtCodigo.Text, New Short)
+    End Function
 
 End Class
