@@ -101,6 +101,8 @@ Public Class InicioTests
                 Assert.Equal("EMPRESA INICIO", f.NombreEmpresaToolStripStatusLabel1.Text)
                 Assert.Equal("127.0.0.1\SQLEXPRESS (TP)", f.NombreBaseDatosToolStripStatusLabel2.Text)
                 Assert.Equal("BD: 001011", f.VersionBaseDatosToolStripStatusLabel3.Text)
+                f.SalirToolStripMenuItem.PerformClick()
+                Assert.True(f.IsDisposed)
             End Using
         Finally
             TestEnv.Sql("UPDATE TABLA_PARAMETROS SET NOMBRE_EMPRESA = @N", "@N", empresa)
