@@ -37,4 +37,15 @@ Public Module Module1
         CADENA_CONEXION_SQLSERVER = "Data Source=" & SERVIDOR_SET_CONECTION_CRYSTAL & ";Initial Catalog=" & nombre_base_datos & ";User ID=" & login & ";Password=" & password
     End Sub
 
+    ''' <summary>DESCRIPCION de la fila TIPO de una tabla de tipos (TIPOS_*).</summary>
+    Friend Function DESCRIPCION_TIPO(ByVal tabla As String, ByVal tipo As Byte) As String
+        Using cn As New SqlConnection(CADENA_CONEXION_SQLSERVER)
+            cn.Open()
+            Using cmd As New SqlCommand("SELECT DESCRIPCION FROM " & tabla & " WHERE TIPO = @TIPO", cn)
+                cmd.Parameters.AddWithValue("@TIPO", tipo)
+                Return Convert.ToString(cmd.ExecuteScalar())
+            End Using
+        End Using
+    End Function
+
 End Module

@@ -3,13 +3,7 @@ Public Class oTIPOS_DIA_SEMANA
 
     Public Shared ReadOnly Property DESCRIPCION(tipo As mTipos.TiposDiaSemanaENUM) As String
         Get
-            Using cn As New SqlConnection(CADENA_CONEXION_SQLSERVER)
-                cn.Open()
-                Using cmd As New SqlCommand("SELECT DESCRIPCION FROM TIPOS_DIA_SEMANA WHERE TIPO = @TIPO", cn)
-                    cmd.Parameters.AddWithValue("@TIPO", CByte(tipo + 1))
-                    Return Convert.ToString(cmd.ExecuteScalar())
-                End Using
-            End Using
+            Return DESCRIPCION_TIPO("TIPOS_DIA_SEMANA", CByte(tipo + 1))
         End Get
     End Property
 
