@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports DrabeTor
 Imports Melrilia_Datos_TP
 
@@ -101,6 +102,9 @@ Public Class InicioTests
                 Assert.Equal("EMPRESA INICIO", f.NombreEmpresaToolStripStatusLabel1.Text)
                 Assert.Equal("127.0.0.1\SQLEXPRESS (TP)", f.NombreBaseDatosToolStripStatusLabel2.Text)
                 Assert.Equal("BD: 001011", f.VersionBaseDatosToolStripStatusLabel3.Text)
+                ' Application.ProductVersion is the runner's here: TP's own is what the main window shows and compares.
+                Dim versionTP = Text.RegularExpressions.Regex.Match(File.ReadAllText(Environment.GetEnvironmentVariable("TP_WS_SETTINGS")), """VersionTP""\s*:\s*""([^""]+)""").Groups(1).Value
+                Assert.Equal(versionTP, GetType(frmMenu).Assembly.GetCustomAttribute(Of AssemblyInformationalVersionAttribute)().InformationalVersion)
                 f.SalirToolStripMenuItem.PerformClick()
                 Assert.True(f.IsDisposed)
             End Using
