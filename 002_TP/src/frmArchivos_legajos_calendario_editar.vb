@@ -6,6 +6,10 @@ Public Class frmArchivos_legajos_calendario_editar
     ''' </summary>
     Public PARAMETRO_LEGAJO As String
 
+    Private Sub frmArchivos_legajos_calendario_editar_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Mono sizes a ToolStripTextBox by its text, so the empty year box would be 0 px wide: it keeps its designed width.
+        AnioToolStripTextBox1.TextBox.MinimumSize = New Size(100, 0)
+    End Sub
 
     Private Sub AnioToolStripTextBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles AnioToolStripTextBox1.LostFocus
         Using cnSQLSERVER As New SqlClient.SqlConnection(CADENA_CONEXION_SQLSERVER)

@@ -101,7 +101,7 @@ Public Class frmArchivos_tabla_legajos_grabar
             txtTipo_horario.ValueMember = "TIPO"
             txtTipo_horario.DisplayMember = "DESCRIPCION"
             txtTipo_horario.DataSource = fuenteDeDatos
-            txtTipo_horario.SelectedValue = TiposHorarioENUM.DIURNO
+            txtTipo_horario.SelectedValue = CByte(TiposHorarioENUM.DIURNO)
 
         End Using
 

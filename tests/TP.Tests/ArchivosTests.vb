@@ -136,7 +136,7 @@ Public Class ArchivosTests
         TestEnv.Sql("DELETE FROM TABLA_LEGAJOS WHERE LEGAJO = '9201'")
         TestEnv.Sql("DELETE FROM TABLA_AREAS WHERE CODIGO = 'T2'") : TestEnv.Sql("DELETE FROM TABLA_GRUPOS WHERE CODIGO = '920'")
         TestEnv.Sql("DELETE FROM TABLA_RELOJES WHERE CODIGO = 82")
-        Dim convenio As Integer
+        Dim convenio As Integer, tipoInicial As Object = Nothing
         Grabar(Sub(t)
             oTABLA_AREAS.INSERT(t, "T2", "AREA A2") : oTABLA_GRUPOS.INSERT(t, "920", "GRUPO A2")
             oTABLA_RELOJES.INSERT(t, 82, "RELOJ A2", "", Integer.MinValue, mTipos.TiposRelojENUM.ZK)
@@ -144,6 +144,7 @@ Public Class ArchivosTests
         End Sub)
         Using f = Abrir(Of frmArchivos_tabla_legajos)()
             Dialogo(Of frmArchivos_tabla_legajos_grabar)(Sub(d)
+                tipoInicial = d.txtTipo_horario.SelectedValue
                 d.cmdGrabar.PerformClick()
                 d.txtLegajo.Text = "9201" : d.txtNombre.Text = "ZARATE DELTA"
                 d.txtTipo_sexo.SelectedValue = CByte(1) : d.txtCodigo_area.SelectedValue = "T2"
@@ -154,6 +155,8 @@ Public Class ArchivosTests
             Ui.Click(f.NuevoToolStripButton)
             Assert.Equal("Número de legajo inválido.", Ui.Messages(0))
             Assert.Equal("920", TestEnv.Scalar("SELECT CODIGO_GRUPO FROM TABLA_LEGAJOS WHERE LEGAJO = '9201'"))
+            Assert.Equal(CByte(mTipos.TiposHorarioENUM.DIURNO), tipoInicial)
+            Assert.Equal(CByte(mTipos.TiposHorarioENUM.DIURNO), TestEnv.Scalar("SELECT TIPO_HORARIO FROM TABLA_LEGAJOS WHERE LEGAJO = '9201'"))
 
             Seleccionar(f.dg, "dgcLegajo", "9201")
             Dialogo(Of frmArchivos_tabla_legajos_grabar)(Sub(d)
@@ -265,13 +268,15 @@ Public Class ArchivosTests
         Legajo("9601", "ZARATE VER")
         Dim h As Short = Horario("HORARIO A6")
         Jornadas("9601", h, New Date(Anio, 5, 4), New Date(Anio, 5, 5), New Date(Anio, 5, 6))
-        Dim filas, turnos As Integer, titulo As String = ""
+        Dim filas, turnos, anchoAnio As Integer, titulo As String = ""
         Calendario("9601", Sub(d)
             titulo = d.Text
+            anchoAnio = d.AnioToolStripTextBox1.Width
             CargarAnio(d)
             filas = d.dg2.Rows.Count : turnos = d.dg3.Rows.Count
         End Sub)
         Assert.Equal("CALENDARIO - LEGAJO: ZARATE VER", titulo)
+        Assert.True(anchoAnio > 0, "the year box is 0 px wide")
         Assert.Equal(3, filas)
         Assert.Equal(1, turnos)
     End Sub
