@@ -62,7 +62,7 @@ Public Class frmMovimientos_licencias_grabar
             Exit Sub
         End If
 
-        If (Melrilia_Datos_TP.oMOVIMIENTOS_LICENCIAS.EXISTE(txtLegajo.Text, fechaComienza, fechaTermina)) Then
+        If (Melrilia_Datos_TP.oMOVIMIENTOS_LICENCIAS.EXISTE(txtLegajo.Text, fechaComienza, fechaTermina, PARAMETRO_REGISTRO)) Then
             MessageBox.Show("Colisióna con otra(s) licencia(s).", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtFecha_comienza.Focus()
             Exit Sub

@@ -29,12 +29,13 @@ Public Class oMOVIMIENTOS_LICENCIAS
         Return CInt(Valor("SELECT COUNT(*)" & WHERE_DIA, legajo, fecha)) > 0
     End Function
 
-    ''' <summary>True si el período se superpone con alguna licencia del legajo.</summary>
-    Public Shared Function EXISTE(legajo As String, fecha_comienza As Date, fecha_termina As Date) As Boolean
+    ''' <summary>True si el período se superpone con alguna licencia del legajo, salvo la de número registro.</summary>
+    Public Shared Function EXISTE(legajo As String, fecha_comienza As Date, fecha_termina As Date, Optional registro As Integer = 0) As Boolean
         Using cn As New SqlConnection(CADENA_CONEXION_SQLSERVER)
             cn.Open()
-            Using cmd As New SqlCommand("SELECT COUNT(*) FROM MOVIMIENTOS_LICENCIAS WHERE LEGAJO = @LEGAJO AND FECHA_COMIENZA <= @FECHA_TERMINA AND FECHA_TERMINA >= @FECHA_COMIENZA", cn)
+            Using cmd As New SqlCommand("SELECT COUNT(*) FROM MOVIMIENTOS_LICENCIAS WHERE LEGAJO = @LEGAJO AND FECHA_COMIENZA <= @FECHA_TERMINA AND FECHA_TERMINA >= @FECHA_COMIENZA AND REGISTRO <> @REGISTRO", cn)
                 cmd.Parameters.AddWithValue("@LEGAJO", legajo)
+                cmd.Parameters.AddWithValue("@REGISTRO", registro)
                 cmd.Parameters.AddWithValue("@FECHA_TERMINA", fecha_termina)
                 cmd.Parameters.AddWithValue("@FECHA_COMIENZA", fecha_comienza)
                 Return CInt(cmd.ExecuteScalar()) > 0

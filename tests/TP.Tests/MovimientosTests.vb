@@ -29,7 +29,7 @@ Public Class MovimientosTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Limpiar()
         TestEnv.Sql("DELETE FROM TABLA_RELOJES WHERE CODIGO BETWEEN 91 AND 106")
-        TestEnv.Sql("DELETE FROM TABLA_LICENCIAS WHERE CODIGO = 97")
+        TestEnv.Sql("DELETE FROM TABLA_LICENCIAS WHERE CODIGO IN (97, 98)")
     End Sub
 
     Private Shared Sub Legajo(ByVal l As String, ByVal nombre As String, Optional ByVal calendario As Object = Nothing)
@@ -338,6 +338,36 @@ Public Class MovimientosTests
         Ui.Answer(DialogResult.Yes)
         Ui.Click(f.BorrarToolStripButton3)
         Assert.Equal(0, Cuenta("MOVIMIENTOS_LICENCIAS WHERE LEGAJO = '97001'"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Licencias_la_modificacion_no_choca_consigo_misma_pero_si_con_otra()
+        TestEnv.Sql("DELETE FROM TABLA_LICENCIAS WHERE CODIGO IN (97, 98)")
+        TestEnv.Sql("INSERT INTO TABLA_LICENCIAS (CODIGO, DESCRIPCION, ACUMULA_AUSENCIAS) VALUES (97, 'LICENCIA PRUEBA', 0), (98, 'OTRA PRUEBA', 0)")
+        TestEnv.Sql("INSERT INTO MOVIMIENTOS_LICENCIAS (LEGAJO, FECHA_COMIENZA, FECHA_TERMINA, CODIGO_LICENCIA) VALUES ('97001', @A, @B, 97), ('97001', @C, @D, 97)",
+                    "@A", #6/1/2024#, "@B", #6/10/2024 11:59:00 PM#, "@C", #6/20/2024#, "@D", #6/25/2024 11:59:00 PM#)
+        Dim f = Mostrar(New frmMovimientos_licencias)
+        Dialogo(Of frmBuscar_movimientos_licencias)(Sub(d)
+                                                        d.txtLegajo.Text = "97001"
+                                                        d.txtFecha_desde_desde.Text = "01/01/2024"
+                                                        d.cmdAceptar.PerformClick()
+                                                    End Sub)
+        Ui.Click(f.BuscarToolStripButton1)
+        Dim registro = TestEnv.Scalar("SELECT REGISTRO FROM MOVIMIENTOS_LICENCIAS WHERE LEGAJO = '97001' AND FECHA_COMIENZA = '20240601'")
+        For Each edicion In {("10/06/2024 23:59", "98"), ("11/06/2024 23:59", "98"), ("21/06/2024 23:59", "97")}
+            Dim e = edicion
+            Elegir(f.dg, "dgcRegistro", registro)
+            Dialogo(Of frmMovimientos_licencias_grabar)(Sub(d)
+                                                            d.txtFecha_termina.Text = e.Item1
+                                                            d.txtCodigo_licencia.Text = e.Item2
+                                                            d.cmdGrabar.PerformClick()
+                                                            If d.Visible Then d.cmdCancelar.PerformClick()
+                                                        End Sub)
+            Ui.Click(f.ModificarToolStripButton1)
+        Next
+        Assert.Equal({"El registro ha sido modificado.", "El registro ha sido modificado.", "Colisióna con otra(s) licencia(s)."}, Ui.Messages)
+        Assert.Equal(1, Cuenta("MOVIMIENTOS_LICENCIAS WHERE REGISTRO = @R AND FECHA_TERMINA = @T AND CODIGO_LICENCIA = 98", "@R", registro, "@T", #6/11/2024 11:59:00 PM#))
         f.Close()
     End Sub
 
