@@ -16,7 +16,7 @@ Module VERSION
     ''' <summary>
     ''' DEBE TENER EL VALOR MAS RECIENTE DE FECHA_VIGENCIA EN HISTORIAL_CAMBIOS_VERSION
     ''' </summary>
-    Public Const FECHA_VERSION_BASE_DE_DATOS As Date = #11/21/2020#
+    Public Const FECHA_VERSION_BASE_DE_DATOS As Date = #3/13/2021#
 
     ''' <summary>
     ''' Kept at module level so the Catch in ACTUALIZA_BASE_DATOS can roll it back. The step methods
@@ -484,7 +484,7 @@ Module VERSION
         Using cmd As New SqlCommand("ALTER TABLE TABLA_CALENDARIOS_TURNOS ADD HORA_ENTRADA DATETIME", trs.Connection, trs)
             cmd.ExecuteNonQuery()
         End Using
-        Using cmd As New SqlCommand("UPDATE TABLA_CALENDARIOS_TURNOS SET HORA_ENTRADA = DATEADD(minute, 60, HORA_INICIA_ENTRADA)", trs.Connection, trs)
+        Using cmd As New SqlCommand("UPDATE TABLA_CALENDARIOS_TURNOS SET HORA_ENTRADA = DATEADD(minute, 120, HORA_INICIA_ENTRADA)", trs.Connection, trs)
             cmd.ExecuteNonQuery()
         End Using
         ' Same ordering as for HORA_ENTRADA: both salida window columns are filled before the
@@ -495,7 +495,7 @@ Module VERSION
         Using cmd As New SqlCommand("ALTER TABLE TABLA_CALENDARIOS_TURNOS ADD HORA_SALIDA DATETIME", trs.Connection, trs)
             cmd.ExecuteNonQuery()
         End Using
-        Using cmd As New SqlCommand("UPDATE TABLA_CALENDARIOS_TURNOS SET HORA_SALIDA = DATEADD(minute, 60, HORA_INICIA_SALIDA)", trs.Connection, trs)
+        Using cmd As New SqlCommand("UPDATE TABLA_CALENDARIOS_TURNOS SET HORA_SALIDA = DATEADD(minute, 120, HORA_INICIA_SALIDA)", trs.Connection, trs)
             cmd.ExecuteNonQuery()
         End Using
 
