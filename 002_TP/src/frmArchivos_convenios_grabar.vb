@@ -35,8 +35,8 @@ Public Class frmArchivos_convenios_grabar
             Me.txtTipos_hora_fin_semana.DataSource = bsTipos
             Me.txtTipos_hora_fin_semana.DisplayMember = "DESCRIPCION"
             Me.txtTipos_hora_fin_semana.ValueMember = "TIPO"
-            ' Cleared after binding, so no weekend type starts selected and the save check forces
-            ' the user to pick one.
+            ' Cleared after binding and again in Load for a new agreement, so no weekend type
+            ' starts selected and the save check forces the user to pick one.
             Me.txtTipos_hora_fin_semana.SelectedIndex = -1
 
         End Using
@@ -59,13 +59,14 @@ Public Class frmArchivos_convenios_grabar
                     Dim Rdo As SqlDataReader
                     Rdo = com.ExecuteReader
 
-                    Rdo.Read()
+                    If Rdo.Read() Then
                     txtDescripcion.Text = Rdo("DESCRIPCION").ToString
                     txtDescontar_minutos.Text = Rdo("DESCONTAR_MINUTOS").ToString
                     txtHoras_normales.Text = Rdo("HORAS_NORMALES").ToString
                     txtHoras_extras_simples.Text = Rdo("HORAS_EXTRAS_SIMPLES").ToString
                     txtTope_horas_extras.Text = Rdo("TOPE_HORAS_EXTRAS").ToString
                     Me.txtTipos_hora_fin_semana.SelectedValue = Rdo("TIPO_HORA_FIN_SEMANA")
+                    End If
 
                     Rdo.Close()
 
@@ -73,6 +74,8 @@ Public Class frmArchivos_convenios_grabar
 
             End Using
 
+        Else
+            Me.txtTipos_hora_fin_semana.SelectedIndex = -1
         End If
 
     End Sub
