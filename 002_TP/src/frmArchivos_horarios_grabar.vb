@@ -68,9 +68,9 @@ Public Class frmArchivos_horarios_grabar
 
             If Not .CANCELADO Then
 
-                ' Rejects the new shift only if an existing shift lies wholly inside its entry to
-                ' exit range. For example, new 8..12 rejects an existing 9..11.
-                If DATATABLE_HORARIOS_TURNOS.Select("HORA_ENTRADA >= " & .HORA_ENTRADA & " AND HORA_SALIDA <= " & .HORA_SALIDA).Count = 0 Then
+                ' Rejects the new shift if an existing shift overlaps any part of its entry to
+                ' exit range. For example, new 8..12 rejects an existing 9..11 or 10..14.
+                If DATATABLE_HORARIOS_TURNOS.Select("HORA_ENTRADA < " & .HORA_SALIDA & " AND HORA_SALIDA > " & .HORA_ENTRADA).Count = 0 Then
 
                     Dim drNuevo As DataRow = DATATABLE_HORARIOS_TURNOS.NewRow
                     drNuevo("DESCRIPCION") = .txtDescripcion.Text
@@ -132,12 +132,12 @@ Public Class frmArchivos_horarios_grabar
 
                 Dim hay_superposicion As Boolean = False
 
-                For Each row As DataRow In DATATABLE_HORARIOS_TURNOS.Select("HORA_ENTRADA >= " & .HORA_ENTRADA & " AND HORA_SALIDA <= " & .HORA_SALIDA)
+                For Each row As DataRow In DATATABLE_HORARIOS_TURNOS.Select("HORA_ENTRADA < " & .HORA_SALIDA & " AND HORA_SALIDA > " & .HORA_ENTRADA)
 
                     ' Skips the shift being edited, matched by its original entry and exit values.
-                    ' A row counts as overlapping only if both its entry and its exit differ from
-                    ' the originals.
-                    If CShort(row("HORA_ENTRADA")) <> HORA_ENTRADA And CShort(row("HORA_SALIDA")) <> HORA_SALIDA Then
+                    ' A row counts as overlapping if its entry or its exit differs from the
+                    ' originals.
+                    If CShort(row("HORA_ENTRADA")) <> HORA_ENTRADA Or CShort(row("HORA_SALIDA")) <> HORA_SALIDA Then
                         hay_superposicion = True
                     End If
 
