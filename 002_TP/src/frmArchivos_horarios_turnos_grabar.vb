@@ -29,16 +29,16 @@ Public Class frmArchivos_horarios_turnos_grabar
     If HORA_ENTRADA <> -32768 Then
       ' Integer division splits minutes into hh:mm. For example, 510 gives 8 h and 510 - 480 = 30
       ' min, shown as "08:30".
-      Dim horas As Short = HORA_ENTRADA \ 60
-      Dim minutos As Short = HORA_ENTRADA - horas * 60
+      Dim horas As Short = (HORA_ENTRADA Mod 1440) \ 60
+      Dim minutos As Short = HORA_ENTRADA Mod 1440 - horas * 60
       txtHora_entrada.Text = Format(horas, "00") + ":" + Format(minutos, "00")
 
       horas = HORA_INICIA_ENTRADA \ 60
       minutos = HORA_INICIA_ENTRADA - horas * 60
       txtHora_inicia_entrada.Text = Format(horas, "00") + ":" + Format(minutos, "00")
 
-      horas = HORA_TERMINA_ENTRADA \ 60
-      minutos = HORA_TERMINA_ENTRADA - horas * 60
+      horas = (HORA_TERMINA_ENTRADA Mod 1440) \ 60
+      minutos = HORA_TERMINA_ENTRADA Mod 1440 - horas * 60
       txtHora_termina_entrada.Text = Format(horas, "00") + ":" + Format(minutos, "00")
 
     End If
@@ -214,7 +214,7 @@ Public Class frmArchivos_horarios_turnos_grabar
 
     If Not Short.TryParse(horaEntra, horas_inicia_salida) Then
       MessageBox.Show("Hora inválida.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Error)
-      txtHora_salida.Focus()
+      txtHora_inicia_salida.Focus()
       Return
     End If
 
@@ -248,7 +248,7 @@ Public Class frmArchivos_horarios_turnos_grabar
 
     If Not Short.TryParse(horaEntra, horas_termina_salida) Then
       MessageBox.Show("Hora inválida.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Error)
-      txtHora_salida.Focus()
+      txtHora_termina_salida.Focus()
       Return
     End If
 
@@ -312,26 +312,31 @@ Public Class frmArchivos_horarios_turnos_grabar
     If HORA_ENTRADA < HORA_INICIA_ENTRADA Then
       MostrarError("Hora de entrada anterior a la hora de inicio de entrada.", "ARCHIVOS > HORARIOS > TURNOS > Grabar", "")
       txtHora_entrada.Focus()
+      Return
     End If
 
     If HORA_TERMINA_ENTRADA < HORA_ENTRADA Then
       MostrarError("Hora que termina la entrada anterior a la hora de entrada.", "ARCHIVOS > HORARIOS > TURNOS > Grabar", "")
       txtHora_termina_entrada.Focus()
+      Return
     End If
 
     If HORA_INICIA_SALIDA < HORA_TERMINA_ENTRADA Then
       MostrarError("Hora que inicia la salida anterior a la hora que termina la entrada.", "ARCHIVOS > HORARIOS > TURNOS > Grabar", "")
       txtHora_inicia_salida.Focus()
+      Return
     End If
 
     If HORA_SALIDA < HORA_INICIA_SALIDA Then
       MostrarError("Hora de salida anterior a la hora que inicia la salida.", "ARCHIVOS > HORARIOS > TURNOS > Grabar", "")
       txtHora_inicia_salida.Focus()
+      Return
     End If
 
     If HORA_TERMINA_SALIDA < HORA_SALIDA Then
       MostrarError("Hora que termina la salida anterior a la hora de salida.", "ARCHIVOS > HORARIOS > TURNOS > Grabar", "")
-      txtHora_inicia_salida.Focus()
+      txtHora_termina_salida.Focus()
+      Return
     End If
 
     ' Closing a modal dialog keeps the instance alive, so the caller can read CANCELADO and the
