@@ -120,7 +120,8 @@ Public Class frmArchivos_legajos_calendario_generar
     '-----------------------------------------------------------------------------------
     Private Sub txtCodigo_horario_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCodigo_horario.KeyPress
 
-        KeyPressed(e, KeyPressedEnum.FECHA)
+        e.Handled = Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar)
+        If Not e.Handled Then KeyPressed(e, KeyPressedEnum.KEY_NUMEROS_ENTEROS)
 
     End Sub
 
