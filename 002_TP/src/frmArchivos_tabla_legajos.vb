@@ -235,13 +235,14 @@ Public Class frmArchivos_tabla_legajos
 
                 '   me fijo si no figura en la tabla de legajos.. lo paso.
                 If oTABLA_LEGAJOS.EXISTE(LEGAJO) = False Then
+                    Dim TIPO_SEXO As Byte = Byte.Parse(SEXO)
                     EN_OK = EN_OK + 1
 
                     ds.LEGAJOS.AddLEGAJOSRow(ds.LEGAJOS.NewLEGAJOSRow)
                     ds.LEGAJOS(EN_OK - 1).LEGAJO = LEGAJO
                     ds.LEGAJOS(EN_OK - 1).NOMBRE = NOMBRE
                     ds.LEGAJOS(EN_OK - 1).NUMERO_DOCUMENTO = NUMERO_DOCUMENTO
-                    ds.LEGAJOS(EN_OK - 1).TIPO_SEXO = Byte.Parse(SEXO)
+                    ds.LEGAJOS(EN_OK - 1).TIPO_SEXO = TIPO_SEXO
                     ds.LEGAJOS(EN_OK - 1).CODIGO_GRUPO = CODIGO_GRUPO
                 Else
                     EN_ERROR += 1
@@ -274,11 +275,13 @@ Public Class frmArchivos_tabla_legajos
 
                 Grabar(ds)
                 Using CN As New SqlConnection(CADENA_CONEXION_SQLSERVER)
-                    Dim SQL As String = oTABLA_LEGAJOS.SQL
+                    Dim SQL As String = oTABLA_LEGAJOS.SQL & " WHERE ACTIVO = 1"
                     Using DAP As New SqlDataAdapter(SQL, CN)
                         DAP.Fill(dtRegistros)
                     End Using
                 End Using
+
+                TOTALIZA()
 
                 Me.Cursor = Cursors.Default
 
