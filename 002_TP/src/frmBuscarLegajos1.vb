@@ -150,6 +150,9 @@ Public Class frmBuscarLegajos1
                 ' Removes the dashes, so "20-12345678-9" is stored as "20123456789".
                 Me.SQL_WHERE &= " AND TABLA_LEGAJOS.CUIL = '" + Strings.Left(Me.txtCuil.Text, 2) + Mid(Me.txtCuil.Text, 4, 8) + Strings.Right(Me.txtCuil.Text, 1) + "'"
             End If
+            If Me.txtCodigo_area.SelectedValue IsNot DBNull.Value Then
+                Me.SQL_WHERE &= " AND TABLA_LEGAJOS.CODIGO_AREA = '" + Replace(txtCodigo_area.SelectedValue.ToString, "'", "''") + "'"
+            End If
             If Me.txtCodigo_grupo.SelectedValue IsNot DBNull.Value Then
                 Me.SQL_WHERE &= " AND TABLA_LEGAJOS.CODIGO_GRUPO = " + txtCodigo_grupo.SelectedValue.ToString
             End If
