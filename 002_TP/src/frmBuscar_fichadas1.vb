@@ -162,9 +162,9 @@ Public Class frmBuscar_fichadas1
         If Not chkActivo.Checked Or Not chkAnulado.Checked Then
             WHERE = WHERE & " AND (MOVIMIENTOS_FICHADAS.ACTIVO = 1 AND 1 = " & IIf(chkActivo.Checked, "1", "0").ToString & " OR " &
                              "MOVIMIENTOS_FICHADAS.ACTIVO = 0 AND 1 = " & IIf(chkAnulado.Checked, "1", "0").ToString & ")"
-            BUSCAR_REGISTRO_FICHADA_ACTIVO = chkActivo.Checked
-            BUSCAR_REGISTRO_FICHADA_ANULADO = chkAnulado.Checked
         End If
+        BUSCAR_REGISTRO_FICHADA_ACTIVO = chkActivo.Checked
+        BUSCAR_REGISTRO_FICHADA_ANULADO = chkAnulado.Checked
 
         Grabar()
 
