@@ -78,11 +78,11 @@ Public Class frmBuscar_movimientos_justificaciones
             ' CAST to DATE drops the time, so both bounds include the whole day. yyyyMMdd is a
             ' date literal SQL Server reads the same under any language setting.
             CADENA_WHERE = CADENA_WHERE & " AND" & _
-                                            " CAST(MOVIMIENTOS_JUSTIFICACIONES.FECHA AS DATE) >= '" & Format(Date.Parse(txtFecha_desde.Text.Substring(0, 10)), "yyyyMMdd") & "'"
+                                            " CAST(MOVIMIENTOS_JUSTIFICACIONES.FECHA AS DATE) >= '" & Format(FechaDesde, "yyyyMMdd") & "'"
         End If
         If Not txtFecha_hasta.Text = "  /  /" Then
             CADENA_WHERE = CADENA_WHERE & " AND" & _
-                                            " CAST(MOVIMIENTOS_JUSTIFICACIONES.FECHA AS DATE) <= '" & Format(Date.Parse(txtFecha_hasta.Text.Substring(0, 10)), "yyyyMMdd") & "'"
+                                            " CAST(MOVIMIENTOS_JUSTIFICACIONES.FECHA AS DATE) <= '" & Format(FechaHasta, "yyyyMMdd") & "'"
         End If
 
         If Not CADENA_WHERE = "" Then
