@@ -159,7 +159,9 @@ Public Class frmListados_movimientos_informe_excepciones
             .crv.ReportSource = rpt
             .Text = Me.Text
             .ShowDialog()
+            .crv.ReportSource = Nothing
         End With
+        rpt.Dispose()
     End Sub
 
     Private Sub SalirToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalirToolStripButton2.Click
@@ -319,11 +321,11 @@ Public Class frmListados_movimientos_informe_excepciones
                 Dim nombre As String = dtLEGAJOS.Rows(I)("NOMBRE").ToString
 
                 ' Start and end are the same date, so each employee is processed for that single
-                ' day. TryParse above has already accepted this text.
+                ' day, the one TryParse accepted above.
                 Dim oProcesoFichadasLEGAJO = New ClassProcesoFichadasLegajo With {
                     .LEGAJO = legajo,
-                    .FECHA_HORA_DESDE = Date.Parse(txtFecha.Text),
-                    .FECHA_HORA_HASTA = Date.Parse(txtFecha.Text)
+                    .FECHA_HORA_DESDE = fecha,
+                    .FECHA_HORA_HASTA = fecha
                 }
 
                 ' These steps run once per employee on a new object. Their results feed
@@ -381,9 +383,7 @@ Public Class frmListados_movimientos_informe_excepciones
 
 
         ' grabamos parametros ------------------------------------
-        If DrabeTor.oConfiguracionLocal.INFORMES_FECHA <> #12:00:00 AM# Then
-            txtFecha.Text = Format(DrabeTor.oConfiguracionLocal.INFORMES_FECHA, "dd/MM/yyyy")
-        End If
+        DrabeTor.oConfiguracionLocal.INFORMES_FECHA = fecha
 
         ' Filters are saved after every run that reaches here, and Load reads them back next time.
         DrabeTor.oConfiguracionLocal.INFORMES_LEGAJO = txtLegajo.Text
