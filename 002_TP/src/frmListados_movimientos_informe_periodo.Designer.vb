@@ -376,7 +376,7 @@ Partial Class frmListados_movimientos_informe_periodo
         Me.txtLegajo.Name = "txtLegajo"
         Me.txtLegajo.Size = New System.Drawing.Size(96, 20)
         Me.txtLegajo.TabIndex = 4
-        Me.txtLegajo.Text = "120"
+        Me.txtLegajo.Text = ""
         '
         'cmdBuscarLegajo
         '
