@@ -334,10 +334,10 @@ Public Class frmListados_movimientos_informe_periodo
             Dim pro As New ClassProcesoFichadasLegajo
 
             pro.LEGAJO = dt(cn).Item("LEGAJO").ToString
-            ' The dates for each employee are parsed again from the text boxes, not taken from
-            ' fecha_desde and fecha_hasta.
-            pro.FECHA_HORA_DESDE = DateTime.Parse(txtFecha_desde.Text)
-            pro.FECHA_HORA_HASTA = DateTime.Parse(txtFecha_hasta.Text)
+            ' The dates for each employee are taken from fecha_desde and fecha_hasta, the period
+            ' validated above.
+            pro.FECHA_HORA_DESDE = fecha_desde
+            pro.FECHA_HORA_HASTA = fecha_hasta
 
             ' The schedule type comes from the employee's own record, not from the schedule-type
             ' filter. FijoFlexible runs both the fixed and flexible fichada passes and reads both
@@ -402,6 +402,9 @@ Public Class frmListados_movimientos_informe_periodo
             Next
             For n = 0 To dsRESULTADOS.EXEPCIONES_FICHADAS_FICHADAS.Count - 1
                 dsINFORME_EMPRESA.EXEPCIONES_FICHADAS_FICHADAS.ImportRow(dsRESULTADOS.EXEPCIONES_FICHADAS_FICHADAS(n))
+            Next
+            For n = 0 To dsRESULTADOS.ERRORES.Count - 1
+                dsINFORME_EMPRESA.ERRORES.ImportRow(dsRESULTADOS.ERRORES(n))
             Next
 
             ' Maximum is count minus one, so the bar is full when the last employee is done. A
@@ -539,7 +542,7 @@ Public Class frmListados_movimientos_informe_periodo
             Try
                 ' The writer uses UTF-8, so a name with accented letters takes more than 50 bytes
                 ' even though it is 50 characters.
-                Dim sw As New StreamWriter(newDocument.FileName)
+                Using sw As New StreamWriter(newDocument.FileName)
 
                 Dim dsIMPORTAR_FICHADAS As New DataSetIMPORTAR_FICHADAS
 
@@ -569,6 +572,7 @@ Public Class frmListados_movimientos_informe_periodo
                 Next
 
                 sw.Close()
+                End Using
                 MessageBox.Show("Los registros han sido grabados.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Catch ex As Exception
                 MostrarError(ex.Message, "LISTADOS > MOVIMIENTOS > INFORME DE HORAS")
@@ -740,5 +744,6 @@ Public Class frmListados_movimientos_informe_periodo
             .ShowDialog()
             .Dispose()
         End With
+        Rpt.Dispose()
     End Sub
 End Class
