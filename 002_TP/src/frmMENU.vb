@@ -11,7 +11,7 @@ Public Class frmMenu
         Try
             Dim oVERSIONES As New wsVERSION.VERSIONES
 
-            If Application.ProductVersion < oVERSIONES.VersionTP Then
+            If My.Application.Info.Version < New System.Version(CStr(oVERSIONES.VersionTP)) Then
                 MessageBox.Show("Hay disponible una versión más reciente de la que está usando actualmente." & vbNewLine & vbNewLine & _
                                 "Versión: " & oVERSIONES.VersionTP & vbNewLine & _
                                 oVERSIONES.ResumenVersionTP, "ATENCION", MessageBoxButtons.OK)
@@ -345,6 +345,8 @@ Public Class frmMenu
             ' The clock stays disabled after this method returns. The EnableDevice menu item turns
             ' it back on.
             CZKEM1.EnableDevice(iMachineNumber, False)
+
+            CZKEM1.Disconnect()
         End If
 
     End Sub
@@ -429,6 +431,7 @@ Public Class frmMenu
 
         Me.Cursor = Cursors.WaitCursor
 
+        Try
         Using oSQLCONNECTION As New SqlClient.SqlConnection(CADENA_CONEXION_SQLSERVER)
             oSQLCONNECTION.Open()
 
@@ -436,8 +439,8 @@ Public Class frmMenu
 
             ' The legajo list, including CODIGO_CALENDARIO, is read into memory before the
             ' transaction starts, through its own connection. The loop depends on it after the
-            ' column has been dropped. Only legajos with ACTIVO = 1 are loaded.
-            Using dataAdapter As New SqlClient.SqlDataAdapter("SELECT * FROM TABLA_LEGAJOS WHERE ACTIVO = 1", Melrilia_Datos_TP.CADENA_CONEXION_SQLSERVER)
+            ' column has been dropped. All legajos are loaded, active or not.
+            Using dataAdapter As New SqlClient.SqlDataAdapter("SELECT * FROM TABLA_LEGAJOS", Melrilia_Datos_TP.CADENA_CONEXION_SQLSERVER)
                 dataAdapter.Fill(oDATATABLE_LEGAJOS)
             End Using
 
@@ -518,6 +521,11 @@ Public Class frmMenu
             ' Nothing above is kept until this line runs.
             oSQLTRANSACTION.Commit()
         End Using
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MostrarError(ex.Message, "HERRAMIENTAS > MIGRAR MASTER #3", "")
+            Exit Sub
+        End Try
 
         Me.Cursor = Cursors.Default
 
