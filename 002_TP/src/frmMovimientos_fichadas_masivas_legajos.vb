@@ -48,12 +48,18 @@ Public Class frmMovimientos_fichadas_masivas_legajos
     End Sub
 
     Private Sub MarcarTodosToolStripButton_Click(sender As Object, e As EventArgs) Handles MarcarTodosToolStripButton.Click
+        If Me.dg.IsCurrentRowDirty Then
+            Me.dg.EndEdit()
+        End If
         For Each dr As DataRow In Me.PARAMETRO_DATAROW_REGISTROS.Rows
             dr("CHECKED") = True
         Next
     End Sub
 
     Private Sub SeleccionarNingunoToolStripButton_Click(sender As Object, e As EventArgs) Handles SeleccionarNingunoToolStripButton.Click
+        If Me.dg.IsCurrentRowDirty Then
+            Me.dg.EndEdit()
+        End If
         For Each dr As DataRow In Me.PARAMETRO_DATAROW_REGISTROS.Rows
             dr("CHECKED") = False
         Next
