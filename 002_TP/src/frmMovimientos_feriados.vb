@@ -201,6 +201,7 @@ Public Class frmMovimientos_feriados
             ' The grid row is removed only after Commit, so a DELETE that throws leaves the
             ' holiday listed.
             bsRegistros.RemoveCurrent()
+            Call totaliza()
 
             MessageBox.Show("El registro ha sido borrado.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If

@@ -249,6 +249,7 @@ Public Class frmMovimientos_fichadas
                 For Each vROW As DataGridViewRow In Me.dg.SelectedRows
                     bsRegistros.Remove(vROW.DataBoundItem)
                 Next
+                totaliza()
 
             End Using
 

@@ -138,6 +138,8 @@ Public Class frmMovimientos_justificaciones
 
         End Using
 
+        totaliza()
+
         MessageBox.Show("El registro ha sido borrado.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
@@ -219,6 +221,8 @@ Public Class frmMovimientos_justificaciones
                 Using oDataAdapter As New SqlDataAdapter(oMOVIMIENTOS_JUSTIFICACIONES.CADENA_SELECT & " WHERE " & frm.CADENA_WHERE, oConexion)
 
                     oDataAdapter.Fill(dtRegistros)
+
+                    totaliza()
 
                     If dtRegistros.Rows.Count = 0 Then
                         MessageBox.Show("No hay registros.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -125,6 +125,8 @@ Public Class frmMovimientos_licencias
 
         End Using
 
+        totaliza()
+
         MessageBox.Show("El registro ha sido borrado.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
@@ -204,6 +206,7 @@ Public Class frmMovimientos_licencias
                     Using da_datos As New SqlClient.SqlDataAdapter(oMOVIMIENTOS_LICENCIAS.CADENA_SELECT & " WHERE " & .CADENA_WHERE, cn)
 
                         da_datos.Fill(dtRegistros)
+                        totaliza()
 
                     End Using
                 End Using

@@ -218,6 +218,7 @@ Public Class frmMovimientos_registro_manula_jornadas
         For Each dr As DataGridViewRow In l
             bsRegistros.Remove(dr.DataBoundItem)
         Next
+        totaliza()
 
         MessageBox.Show("Los registros han sido borrados.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
