@@ -70,8 +70,8 @@ Public Class frmMovimientos_feriados
 
             ' DayOfWeek counts from Sunday as 0, so Day - DayOfWeek is the last Sunday. DateSerial
             ' carries negative or oversized days into the next month. For example, on Wednesday
-            ' the 10th the range is Sunday the 7th through Sunday the 14th, both included.
-            Dim Consulta = oMOVIMIENTOS_FERIADOS.CADENA_SELECT & " WHERE MOVIMIENTOS_FERIADOS.FECHA >= '" & Format(DateSerial(Date.Today.Year, Date.Today.Month, Date.Today.Day - Date.Today.DayOfWeek), "yyyyMMdd") & "' AND MOVIMIENTOS_FERIADOS.FECHA <= '" & Format(DateSerial(Date.Today.Year, Date.Today.Month, Date.Today.Day - Date.Today.DayOfWeek + 7), "yyyyMMdd") & "'"
+            ' the 10th the range is Sunday the 7th through Saturday the 13th, both included.
+            Dim Consulta = oMOVIMIENTOS_FERIADOS.CADENA_SELECT & " WHERE MOVIMIENTOS_FERIADOS.FECHA >= '" & Format(DateSerial(Date.Today.Year, Date.Today.Month, Date.Today.Day - Date.Today.DayOfWeek), "yyyyMMdd") & "' AND MOVIMIENTOS_FERIADOS.FECHA <= '" & Format(DateSerial(Date.Today.Year, Date.Today.Month, Date.Today.Day - Date.Today.DayOfWeek + 6), "yyyyMMdd") & "'"
             Using sqlda As New SqlClient.SqlDataAdapter(Consulta, sqlconn)
                 dtRegistros.Rows.Clear()
                 sqlda.Fill(dtRegistros)

@@ -69,7 +69,7 @@ Public Class frmMovimientos_fichadas
             vCONEXION.Open()
             Dim sSQL As String = Melrilia_Datos_TP.oMOVIMIENTOS_FICHADAS.SQL &
                                  " WHERE MOVIMIENTOS_FICHADAS.ACTIVO = 1 AND CONVERT(DATE, MOVIMIENTOS_FICHADAS.FECHA_HORA) >= '" & Format(DateSerial(Date.Today.Year, Date.Today.Month, Date.Today.Day - Date.Today.DayOfWeek), "yyyyMMdd") & "'" &
-                                 " AND CONVERT(DATE, MOVIMIENTOS_FICHADAS.FECHA_HORA) <= '" & Format(DateSerial(Today.Year, Today.Month, Today.Day - Today.DayOfWeek + 7), "yyyyMMdd") & "'"
+                                 " AND CONVERT(DATE, MOVIMIENTOS_FICHADAS.FECHA_HORA) <= '" & Format(DateSerial(Today.Year, Today.Month, Today.Day - Today.DayOfWeek + 6), "yyyyMMdd") & "'"
 
             Using vDA As New SqlClient.SqlDataAdapter(sSQL, vCONEXION)
                 dtRegistros.Rows.Clear()

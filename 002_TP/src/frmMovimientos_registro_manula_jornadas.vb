@@ -113,7 +113,11 @@ Public Class frmMovimientos_registro_manula_jornadas
                 cmd.Parameters.AddWithValue("@FECHA", tmp)
 
                 dr = cmd.ExecuteReader
-                dr.Read()
+                If Not dr.Read() Then
+                    dr.Close()
+                    MessageBox.Show("No se encontró el registro.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                End If
 
                 frm.txtLegajo.Text = dr("LEGAJO").ToString
                 frm.txtFecha.Text = Format(dr("FECHA"), "dd/MM/yyyy")
@@ -251,7 +255,7 @@ Public Class frmMovimientos_registro_manula_jornadas
         Using cn As New SqlClient.SqlConnection(CADENA_CONEXION_SQLSERVER)
             cn.Open()
             sql = MOVIMIENTOS_JORNADAS_SQL & " WHERE MOVIMIENTOS_JORNADAS.FECHA >= '" & Format(DateSerial(Now.Date.Year, Now.Date.Month, Now.Date.Day - Now.DayOfWeek), "yyyyMMdd") & "'" & _
-                                           " AND MOVIMIENTOS_JORNADAS.FECHA <= '" & Format(DateSerial(Now.Date.Year, Now.Date.Month, Now.Date.Day - Now.DayOfWeek + 7), "yyyyMMdd") & "'"
+                                           " AND MOVIMIENTOS_JORNADAS.FECHA <= '" & Format(DateSerial(Now.Date.Year, Now.Date.Month, Now.Date.Day - Now.DayOfWeek + 6), "yyyyMMdd") & "'"
             Using da As New SqlClient.SqlDataAdapter(sql, cn)
                 dtRegistros.Rows.Clear()
                 da.Fill(dtRegistros)
