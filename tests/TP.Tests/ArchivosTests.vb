@@ -118,6 +118,9 @@ Public Class ArchivosTests
     <Fact>
     Public Sub A1_lista_y_busqueda_de_legajos()
         Legajo("9101", "QUIROGA ALFA") : Legajo("9102", "QUIROGA BETA", False) : Legajo("9103", "YBARRA GAMA")
+        TestEnv.Sql("DELETE FROM TABLA_AREAS WHERE CODIGO = 'T1'")
+        Grabar(Sub(t) oTABLA_AREAS.INSERT(t, "T1", "AREA A1"))
+        TestEnv.Sql("UPDATE TABLA_LEGAJOS SET CODIGO_AREA = 'T1' WHERE LEGAJO = '9103'")
         Using f = Abrir(Of frmArchivos_tabla_legajos)()
             Assert.Contains("9101", Valores(f.dg, "dgcLegajo"))
             Assert.DoesNotContain("9102", Valores(f.dg, "dgcLegajo"))
@@ -128,6 +131,12 @@ Public Class ArchivosTests
             End Sub)
             Ui.Click(f.BuscarToolStripButton2)
             Assert.Equal({"9101", "9102"}, Valores(f.dg, "dgcLegajo").OrderBy(Function(x) x))
+            Dialogo(Of frmBuscarLegajos1)(Sub(b)
+                b.txtCodigo_area.SelectedValue = "T1"
+                b.cmdAceptar.PerformClick()
+            End Sub)
+            Ui.Click(f.BuscarToolStripButton2)
+            Assert.Equal({"9103"}, Valores(f.dg, "dgcLegajo"))
         End Using
     End Sub
 
@@ -176,12 +185,13 @@ Public Class ArchivosTests
 
     <Fact>
     Public Sub A3_importa_legajos_de_archivo_de_ancho_fijo()
-        TestEnv.Sql("DELETE FROM TABLA_LEGAJOS WHERE LEGAJO IN ('9301', '9302')")
+        TestEnv.Sql("DELETE FROM TABLA_LEGAJOS WHERE LEGAJO IN ('9301', '9302', '9303')")
         TestEnv.Sql("DELETE FROM TABLA_GRUPOS WHERE CODIGO = '930'")
         Grabar(Sub(t) oTABLA_GRUPOS.INSERT(t, "930", "GRUPO A3"))
         Dim archivo As String = Path.Combine(TestEnv.Carpeta, "legajos.txt")
         File.WriteAllLines(archivo, {"9301".PadRight(12) & "ZARATE IMPORTADO".PadRight(50) & "20111222".PadRight(11) & "1" & "930".PadRight(10),
                                      "RENGLON CORTO",
+                                     "9303".PadRight(12) & "SEXO INVALIDO".PadRight(50) & "20555666".PadRight(11) & "X" & "930".PadRight(10),
                                      "9302".PadRight(12) & "YBARRA IMPORTADA".PadRight(50) & "27333444".PadRight(11) & "2" & "NOEXISTE".PadRight(10)})
         Using f = Abrir(Of frmArchivos_tabla_legajos)()
             Ui.OnDialog(Of Form)(Sub(d)
@@ -190,10 +200,10 @@ Public Class ArchivosTests
                 CType(campo("fileNameComboBox"), ComboBox).Text = archivo
                 CType(campo("openSaveButton"), Button).PerformClick()
             End Sub)
-            Ui.Answer(DialogResult.Yes, DialogResult.Yes)
+            Ui.Answer(DialogResult.Yes, DialogResult.Yes, DialogResult.Yes)
             Ui.Click(f.ImportarToolStripButton1)
-            Assert.Contains("Ignorar y continuar?", Ui.Messages(0))
-            Assert.Equal("Desea agregar 2 registros?", Ui.Messages(1))
+            Assert.Contains("Ignorar y continuar?", Ui.Messages(1))
+            Assert.Equal("Desea agregar 2 registros?", Ui.Messages(2))
             Dim dt = TestEnv.Table("SELECT LEGAJO, NOMBRE, NUMERO_DOCUMENTO, TIPO_SEXO, CODIGO_GRUPO FROM TABLA_LEGAJOS WHERE LEGAJO IN ('9301', '9302') ORDER BY LEGAJO")
             Assert.Equal({"9301", "ZARATE IMPORTADO", "20111222", "1", "930"}, dt.Rows(0).ItemArray.Select(Function(x) x.ToString))
             Assert.Equal({"9302", "YBARRA IMPORTADA", "27333444", "2", ""}, dt.Rows(1).ItemArray.Select(Function(x) x.ToString))
@@ -459,14 +469,21 @@ Public Class ArchivosTests
                 t.txtHora_inicia_salida.Text = "11:00" : t.txtHora_salida.Text = "12:00" : t.txtHora_termina_salida.Text = "13:00"
                 t.cmdGrabar.PerformClick()
             End Sub)
+            Dialogo(Of frmArchivos_horarios_turnos_grabar)(Sub(t)
+                t.txtDescripcion.Text = "TARDE"
+                t.txtHora_inicia_entrada.Text = "09:00" : t.txtHora_entrada.Text = "10:00" : t.txtHora_termina_entrada.Text = "11:00"
+                t.txtHora_inicia_salida.Text = "13:00" : t.txtHora_salida.Text = "14:00" : t.txtHora_termina_salida.Text = "15:00"
+                t.cmdGrabar.PerformClick()
+            End Sub)
             Dialogo(Of frmArchivos_horarios_grabar)(Sub(d)
                 d.txtDescripcion.Text = "HORARIO A14"
                 d.cmdAceptar.PerformClick()
                 d.NuevoToolStripButton.PerformClick()
+                d.NuevoToolStripButton.PerformClick()
                 d.cmdAceptar.PerformClick()
             End Sub)
             Ui.Click(f.NuevoHorarioToolStripButton)
-            Assert.Equal("No ha definido el o los turnos.", Ui.Messages(0))
+            Assert.Equal({"No ha definido el o los turnos.", "Superposición de intérvalos."}, Ui.Messages)
             Dim codigo = TestEnv.Scalar("SELECT CODIGO FROM TABLA_HORARIOS WHERE DESCRIPCION = 'HORARIO A14'")
             Assert.Equal({"MAÑANA", "480", "720"}, TestEnv.Table("SELECT DESCRIPCION, HORA_ENTRADA, HORA_SALIDA FROM TABLA_HORARIOS_TURNOS WHERE CODIGO = @C", "@C", codigo).Rows(0).ItemArray.Select(Function(x) x.ToString))
             Seleccionar(f.dg, "dgcCodigo", codigo.ToString)

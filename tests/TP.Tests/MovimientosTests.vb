@@ -478,10 +478,15 @@ Public Class MovimientosTests
             TestEnv.Sql("INSERT INTO TABLA_CALENDARIOS_TURNOS (CODIGO, FECHA, DESCRIPCION, HORA_ENTRADA, HORA_SALIDA) VALUES (1, '20240102', 'TURNO', @E, @S)",
                         "@E", New Date(2024, 1, 2, 8, 0, 0), "@S", New Date(2024, 1, 2, 12, 0, 0))
             Legajo("97001", "MOVTEST UNO", 1)
+            Legajo("97002", "MOVTEST BAJA", 1)
+            TestEnv.Sql("UPDATE TABLA_LEGAJOS SET ACTIVO = 0 WHERE LEGAJO = '97002'")
             Dim m As New frmMenu
             Ui.Click(m.MigrarALaVersiónMaster3ToolStripMenuItem)
-            m.Dispose()
             Vio("Proceso concluido.")
+            Ui.Click(m.MigrarALaVersiónMaster3ToolStripMenuItem)
+            m.Dispose()
+            Assert.Equal(4, Ui.Messages.Count)
+            Assert.Equal(1, Cuenta("TABLA_LEGAJOS_JORNADAS WHERE LEGAJO = '97002'"))
             Assert.Equal(1, Cuenta("TABLA_LEGAJOS_JORNADAS WHERE LEGAJO = '97001' AND DESCRIPCION_HORARIO = 'MAÑANA'"))
             Assert.Equal(1, Cuenta("TABLA_LEGAJOS_JORNADAS_TURNOS WHERE LEGAJO = '97001' AND DESCRIPCION_TURNO = 'TURNO'"))
             Assert.Equal(1, Cuenta("TABLA_LEGAJOS INNER JOIN TABLA_CONVENIOS ON TABLA_CONVENIOS.CODIGO = TABLA_LEGAJOS.CODIGO_CONVENIO WHERE LEGAJO = '97001' AND TABLA_CONVENIOS.DESCRIPCION = 'FLEXIBLES'"))
