@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Creates TP's database on the local MariaDB (started by scripts/services.sh start) and loads the schema
-# script 002_TP/db/TP.sql through the SQL Server stand-in's loader, i.e. the same T-SQL translation the
+# script TP/db/TP.sql through the SQL Server stand-in's loader, i.e. the same T-SQL translation the
 # program's own statements get. Also creates the login tp/tp the program uses.
 # Usage: scripts/create-database.sh [DBNAME]      (default TP; drops and recreates it)
 set -euo pipefail
@@ -24,4 +24,4 @@ GRANT ALL PRIVILEGES ON \`TP\\_%\`.* TO 'tp'@'localhost', 'tp'@'127.0.0.1';
 GRANT ALL PRIVILEGES ON \`$DB\`.* TO 'tp'@'localhost', 'tp'@'127.0.0.1';
 SQL
 [ -f "$DLL" ] || dotnet build "$PROJ" -c Release -nologo -v q
-dotnet "$DLL" --load "$DB" "$ROOT/002_TP/db/TP.sql"
+dotnet "$DLL" --load "$DB" "$ROOT/TP/db/TP.sql"
