@@ -472,15 +472,14 @@ Public Class frmMenu
             For Each oDATAROW As DataRow In oDATATABLE_LEGAJOS.Rows
                 ' A legajo with a NULL CODIGO_CALENDARIO gets no jornada or turno rows.
                 If oDATAROW.Item("CODIGO_CALENDARIO") IsNot DBNull.Value Then
-                    ' iCODIGO_CONVENIO holds the legajo's CODIGO_CALENDARIO. It is used as the
-                    ' CODIGO to look up in the calendar tables.
-                    Dim iCODIGO_CONVENIO As Integer = CType(oDATAROW.Item("CODIGO_CALENDARIO"), Integer)
+                    ' The legajo's CODIGO_CALENDARIO is the CODIGO to look up in the calendar tables.
+                    Dim iCODIGO_CALENDARIO As Integer = CType(oDATAROW.Item("CODIGO_CALENDARIO"), Integer)
 
                     ' This copies every day row of the calendar once per legajo. Three legajos
                     ' sharing a calendar that has 30 rows give 90 rows in TABLA_LEGAJOS_JORNADAS.
                     Using SqlCmd1 As New SqlClient.SqlCommand("INSERT INTO TABLA_LEGAJOS_JORNADAS (LEGAJO, FECHA, CODIGO_HORARIO, DESCRIPCION_HORARIO, F_ALTA, F_MODI, USUARIO) SELECT @LEGAJO, FECHA, CODIGO_HORARIO, DESCRIPCION_HORARIO, F_ALTA, F_MODI, USUARIO FROM TABLA_CALENDARIOS_JORNADAS WHERE CODIGO = @CODIGO", oSQLTRANSACTION.Connection, oSQLTRANSACTION)
                         SqlCmd1.Parameters.AddWithValue("@LEGAJO", oDATAROW.Item("LEGAJO"))
-                        SqlCmd1.Parameters.AddWithValue("@CODIGO", iCODIGO_CONVENIO)
+                        SqlCmd1.Parameters.AddWithValue("@CODIGO", iCODIGO_CALENDARIO)
                         SqlCmd1.ExecuteNonQuery()
                     End Using
 
@@ -489,7 +488,7 @@ Public Class frmMenu
                     ' goes into DESCRIPCION_TURNO.
                     Using SqlCmd1 As New SqlClient.SqlCommand("INSERT INTO TABLA_LEGAJOS_JORNADAS_TURNOS (LEGAJO, FECHA, DESCRIPCION_TURNO, HORA_ENTRADA, HORA_INICIA_ENTRADA, HORA_TERMINA_ENTRADA, HORA_SALIDA, HORA_INICIA_SALIDA, HORA_TERMINA_SALIDA, F_ALTA, F_MODI, USUARIO) SELECT @LEGAJO, FECHA, DESCRIPCION, HORA_ENTRADA, HORA_INICIA_ENTRADA, HORA_TERMINA_ENTRADA, HORA_SALIDA, HORA_INICIA_SALIDA, HORA_TERMINA_SALIDA, F_ALTA, F_MODI, USUARIO FROM TABLA_CALENDARIOS_TURNOS WHERE CODIGO = @CODIGO", oSQLTRANSACTION.Connection, oSQLTRANSACTION)
                         SqlCmd1.Parameters.AddWithValue("@LEGAJO", oDATAROW.Item("LEGAJO"))
-                        SqlCmd1.Parameters.AddWithValue("@CODIGO", iCODIGO_CONVENIO)
+                        SqlCmd1.Parameters.AddWithValue("@CODIGO", iCODIGO_CALENDARIO)
                         SqlCmd1.ExecuteNonQuery()
                     End Using
                 End If
