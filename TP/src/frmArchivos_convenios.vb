@@ -9,13 +9,13 @@ Public Class frmArchivos_convenios
 	''' <summary>
 	''' This fires because KeyPreview is set, so the form sees Escape before the grid.
 	''' </summary>
-	Private Sub frmArchivos_calendarios_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+	Private Sub frmArchivos_convenios_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
 		If e.KeyCode = Keys.Escape Then
 			SalirToolStripButton_Click(sender, e)
 		End If
 	End Sub
 
-	Private Sub frmArchivos_calendarios_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+	Private Sub frmArchivos_convenios_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 		Dim str As String = oTABLA_CONVENIOS.SQL & " ORDER BY DESCRIPCION"
 		Using da As New SqlDataAdapter(str, CADENA_CONEXION_SQLSERVER)

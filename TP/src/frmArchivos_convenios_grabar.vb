@@ -44,7 +44,7 @@ Public Class frmArchivos_convenios_grabar
 
     End Sub
 
-    Private Sub frmArchivos_horarios_calendario_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmArchivos_convenios_grabar_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         If PARAMETRO_CODIGO <> Int32.MinValue Then
 

@@ -4,7 +4,7 @@ Public Class frmArchivos_horarios
     Private bsHorarios As New BindingSource
     Private dtHorarios As New DataTable
 
-    Private Sub frmArchivos_Jornadas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmArchivos_horarios_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.WindowState = FormWindowState.Maximized
 
         Dim Sql As String = oTABLA_HORARIOS.SQL & " ORDER BY DESCRIPCION"

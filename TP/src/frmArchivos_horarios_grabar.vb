@@ -10,7 +10,7 @@ Public Class frmArchivos_horarios_grabar
     Public DATATABLE_HORARIOS_TURNOS As DataTable
     Dim bs As New BindingSource
 
-    Private Sub frmArchivos_jornadas_grabar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmArchivos_horarios_grabar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' A caller may set the table before showing the dialog, to edit existing shifts. Otherwise
         ' it starts empty.

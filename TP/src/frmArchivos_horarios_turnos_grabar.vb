@@ -22,7 +22,7 @@ Public Class frmArchivos_horarios_turnos_grabar
   Public HORA_INICIA_SALIDA As Short = -32768
   Public HORA_TERMINA_SALIDA As Short = -32768
 
-  Private Sub frmArchivos_jornadas_intervalos_grabar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+  Private Sub frmArchivos_horarios_turnos_grabar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
     '
     ' Inicializo los campos
     '
@@ -89,7 +89,7 @@ Public Class frmArchivos_horarios_turnos_grabar
   ''' KeyPreview is on, so F12 reaches the form from any box and runs the same validation and save
   ''' as the Grabar button.
   ''' </summary>
-  Private Sub frmArchivos_jornadas_intervalos_grabar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+  Private Sub frmArchivos_horarios_turnos_grabar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
     If e.KeyCode = Keys.F12 Then
       cmdGrabar_Click(sender, e)
     End If

@@ -81,7 +81,7 @@ Partial Public Class frmArchivos_legajos_calendario_almanaque
         End With
     End Sub
 
-    Private Sub frmArchivos_calendarios_jornadas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmArchivos_legajos_calendario_almanaque_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         For Each r As DataGridViewRow In dgHorarios.Rows
             ' COLOR returns an ARGB integer for the shift code. The swatch cell shows that colour
             ' and is deselected so it does not look picked.

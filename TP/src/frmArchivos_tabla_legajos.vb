@@ -10,7 +10,7 @@ Public Class frmArchivos_tabla_legajos
     Private bsRegistros As New BindingSource()
     Private dtRegistros As New DataTable()
 
-    Private Sub frmArchivosClientes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmArchivos_tabla_legajos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Me.WindowState = FormWindowState.Maximized
 

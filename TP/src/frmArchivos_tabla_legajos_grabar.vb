@@ -111,12 +111,12 @@ Public Class frmArchivos_tabla_legajos_grabar
     ''' KeyPreview is on in the designer, so F12 reaches the form even when a control has focus. It
     ''' runs the same checks as the Grabar button.
     ''' </summary>
-    Private Sub frmArchivos_transportistas2_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub frmArchivos_tabla_legajos_grabar_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.F12 Then cmdGrabar_Click(sender, e)
 
     End Sub
 
-    Private Sub frmArchivosTransportistas2_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmArchivos_tabla_legajos_grabar_Load(sender As Object, e As EventArgs) Handles Me.Load
 
 
         ' This selects the first item of the list in its sorted order. When editing, Mostrar then

@@ -9,7 +9,7 @@ Public Class frmBase_datos
     ''' </summary>
     Public cancelado As Boolean = True
 
-    Private Sub frmEmpresas_base_datos_buscar_folder_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmBase_datos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If oConfiguracionLocal.SERVIDOR_SQLSERVER <> "" Then
             txtServidor.Text = oConfiguracionLocal.SERVIDOR_SQLSERVER
             txtInstancia.Text = oConfiguracionLocal.INSTANCIA_SQLSERVER

@@ -208,7 +208,7 @@ Public Class frmBuscar_fichadas1
     ''' <summary>
     ''' KeyPreview is on, so F12 reaches this handler from any control.
     ''' </summary>
-    Private Sub frmBuscar_ventas_factura1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmBuscar_fichadas1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F12 Then
             cmdAceptar_Click(sender, e)
             Exit Sub

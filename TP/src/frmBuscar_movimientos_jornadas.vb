@@ -99,7 +99,7 @@ Public Class frmBuscar_movimientos_jornadas
     ''' <summary>
     ''' KeyPreview lets F12 accept from any field.
     ''' </summary>
-    Private Sub frmBuscar_ventas_factura1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmBuscar_movimientos_jornadas_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F12 Then
             Call cmdAceptar_Click(sender, e)
         End If

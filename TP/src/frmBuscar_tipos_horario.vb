@@ -30,7 +30,7 @@ Public Class frmBuscar_tipos_horario
         End Using
     End Sub
 
-    Private Sub frmBuscar_tabla_horarios_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmBuscar_tipos_horario_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F12 Then lv_Click(sender, e)
         If e.KeyCode = Keys.Escape Then
             CANCELADO = True

@@ -80,7 +80,7 @@ Public Class frmListados_movimientos_informe_excepciones
         End Using
     End Sub
 
-    Private Sub frmListados_movimientos_reloj_informe_horas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmListados_movimientos_informe_excepciones_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ProgresoToolStripProgressBar.Visible = False
         ProcesoToolStripStatusLabel.Visible = False

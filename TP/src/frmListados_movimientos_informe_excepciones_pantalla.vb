@@ -6,7 +6,7 @@ Public Class frmListados_movimientos_informe_excepciones_pantalla
     ''' <summary>
     ''' dsINFORME_EMPRESA must be set before the form loads, because it is read here unchecked.
     ''' </summary>
-    Private Sub frmListados_movimientos_informe_control_pantalla_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmListados_movimientos_informe_excepciones_pantalla_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         dg.AutoGenerateColumns = False
         Dim bs As New BindingSource

@@ -135,7 +135,7 @@ Public Class frmListados_movimientos_informe_periodo
     ''' Runs after the constructor has bound the combos, so the saved values can be selected. -32768
     ''' and an empty string are the "no filter" values saved by ProcesarToolStripButton1_Click.
     ''' </summary>
-    Private Sub frmListados_movimientos_reloj_informe_horas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmListados_movimientos_informe_periodo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ProgresoToolStripProgressBar.Visible = False
         ProcesoToolStripStatusLabel.Visible = False

@@ -5,7 +5,7 @@ Public Class frmMovimientos_fichadas_masivas_legajos
     Public CANCELADO As Boolean = True
     Public PARAMETRO_DATAROW_REGISTROS As DataTable
 
-    Private Sub frmBuscarLegajos2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMovimientos_fichadas_masivas_legajos_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         ' Adds the column to the caller's own table, which is how the caller reads the ticks
         ' afterwards; adding it to the same table twice throws.

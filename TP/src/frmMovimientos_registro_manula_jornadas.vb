@@ -13,7 +13,7 @@ Public Class frmMovimientos_registro_manula_jornadas
         " LEFT JOIN TABLA_LEGAJOS ON TABLA_LEGAJOS.LEGAJO = MOVIMIENTOS_JORNADAS.LEGAJO)" & _
         " LEFT JOIN TIPOS_DIA_SEMANA ON TIPOS_DIA_SEMANA.TIPO = DATEPART(dw, MOVIMIENTOS_JORNADAS.FECHA))"
 
-    Private Sub frmArchivos_calendarios_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMovimientos_registro_manula_jornadas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'tomo estructura de tabla
         Dim sql As String = MOVIMIENTOS_JORNADAS_SQL & " WHERE 1 = 0"
