@@ -11,22 +11,22 @@ Public Class frmArchivos_horarios_turnos_grabar
   Public CANCELADO As Boolean = True
   Public CODIGO As Short = 0
   ''' <summary>
-  ''' -32768 (Short.MinValue) means "no value". Load fills the entry boxes only when HORA_ENTRADA
+  ''' Short.MinValue means "no value". Load fills the entry boxes only when HORA_ENTRADA
   ''' differs from it, and the exit boxes only when HORA_SALIDA does. The two window bounds of each
   ''' group are read without their own check.
   ''' </summary>
-  Public HORA_ENTRADA As Short = -32768
-  Public HORA_INICIA_ENTRADA As Short = -32768
-  Public HORA_TERMINA_ENTRADA As Short = -32768
-  Public HORA_SALIDA As Short = -32768
-  Public HORA_INICIA_SALIDA As Short = -32768
-  Public HORA_TERMINA_SALIDA As Short = -32768
+  Public HORA_ENTRADA As Short = Short.MinValue
+  Public HORA_INICIA_ENTRADA As Short = Short.MinValue
+  Public HORA_TERMINA_ENTRADA As Short = Short.MinValue
+  Public HORA_SALIDA As Short = Short.MinValue
+  Public HORA_INICIA_SALIDA As Short = Short.MinValue
+  Public HORA_TERMINA_SALIDA As Short = Short.MinValue
 
   Private Sub frmArchivos_horarios_turnos_grabar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
     '
     ' Inicializo los campos
     '
-    If HORA_ENTRADA <> -32768 Then
+    If HORA_ENTRADA <> Short.MinValue Then
       ' Integer division splits minutes into hh:mm. For example, 510 gives 8 h and 510 - 480 = 30
       ' min, shown as "08:30".
       Dim horas As Short = (HORA_ENTRADA Mod 1440) \ 60
@@ -43,7 +43,7 @@ Public Class frmArchivos_horarios_turnos_grabar
 
     End If
 
-    If HORA_SALIDA <> -32768 Then
+    If HORA_SALIDA <> Short.MinValue Then
       Dim horas As Short
       Dim minutos As Short
 

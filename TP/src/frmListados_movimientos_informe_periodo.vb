@@ -157,11 +157,11 @@ Public Class frmListados_movimientos_informe_periodo
             txtCodigo_area.SelectedValue = oConfiguracionLocal.INFORMES_CODIGO_AREA
         End If
 
-        If oConfiguracionLocal.INFORMES_CODIGO_GRUPO <> -32768 Then
+        If oConfiguracionLocal.INFORMES_CODIGO_GRUPO <> Short.MinValue Then
             txtCodigo_grupo.SelectedValue = oConfiguracionLocal.INFORMES_CODIGO_GRUPO.ToString
         End If
 
-        If oConfiguracionLocal.INFORMES_CODIGO_RELOJ <> -32768 AndAlso oTABLA_RELOJES.EXISTE(oConfiguracionLocal.INFORMES_CODIGO_RELOJ) Then
+        If oConfiguracionLocal.INFORMES_CODIGO_RELOJ <> Short.MinValue AndAlso oTABLA_RELOJES.EXISTE(oConfiguracionLocal.INFORMES_CODIGO_RELOJ) Then
             txtCodigo_reloj.SelectedValue = oConfiguracionLocal.INFORMES_CODIGO_RELOJ
         End If
 
@@ -442,12 +442,12 @@ Public Class frmListados_movimientos_informe_periodo
             ' CShort requires the group and clock codes to fit in 16 bits.
             oConfiguracionLocal.INFORMES_CODIGO_GRUPO = CShort(txtCodigo_grupo.SelectedValue)
         Else
-            oConfiguracionLocal.INFORMES_CODIGO_GRUPO = CShort(-32768)
+            oConfiguracionLocal.INFORMES_CODIGO_GRUPO = Short.MinValue
         End If
         If txtCodigo_reloj.SelectedValue IsNot DBNull.Value Then
             oConfiguracionLocal.INFORMES_CODIGO_RELOJ = CShort(txtCodigo_reloj.SelectedValue)
         Else
-            oConfiguracionLocal.INFORMES_CODIGO_RELOJ = CShort(-32768)
+            oConfiguracionLocal.INFORMES_CODIGO_RELOJ = Short.MinValue
         End If
         oConfiguracionLocal.INFORMES_MOSTRAR_DETALLES = chkMostrarDetalles.Checked
         oConfiguracionLocal.INFORMES_MOSTRAR_FICHADAS = chkMostrarFichadas.Checked
