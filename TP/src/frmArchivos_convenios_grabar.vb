@@ -60,12 +60,12 @@ Public Class frmArchivos_convenios_grabar
                     Rdo = com.ExecuteReader
 
                     If Rdo.Read() Then
-                    txtDescripcion.Text = Rdo("DESCRIPCION").ToString
-                    txtDescontar_minutos.Text = Rdo("DESCONTAR_MINUTOS").ToString
-                    txtHoras_normales.Text = Rdo("HORAS_NORMALES").ToString
-                    txtHoras_extras_simples.Text = Rdo("HORAS_EXTRAS_SIMPLES").ToString
-                    txtTope_horas_extras.Text = Rdo("TOPE_HORAS_EXTRAS").ToString
-                    Me.txtTipos_hora_fin_semana.SelectedValue = Rdo("TIPO_HORA_FIN_SEMANA")
+                        txtDescripcion.Text = Rdo("DESCRIPCION").ToString
+                        txtDescontar_minutos.Text = Rdo("DESCONTAR_MINUTOS").ToString
+                        txtHoras_normales.Text = Rdo("HORAS_NORMALES").ToString
+                        txtHoras_extras_simples.Text = Rdo("HORAS_EXTRAS_SIMPLES").ToString
+                        txtTope_horas_extras.Text = Rdo("TOPE_HORAS_EXTRAS").ToString
+                        Me.txtTipos_hora_fin_semana.SelectedValue = Rdo("TIPO_HORA_FIN_SEMANA")
                     End If
 
                     Rdo.Close()

@@ -544,34 +544,33 @@ Public Class frmListados_movimientos_informe_periodo
                 ' even though it is 50 characters.
                 Using sw As New StreamWriter(newDocument.FileName)
 
-                Dim dsIMPORTAR_FICHADAS As New DataSetIMPORTAR_FICHADAS
+                    Dim dsIMPORTAR_FICHADAS As New DataSetIMPORTAR_FICHADAS
 
-                For n = 0 To dsINFORME_EMPRESA.RESUMEN.Rows.Count - 1
+                    For n = 0 To dsINFORME_EMPRESA.RESUMEN.Rows.Count - 1
 
-                    Dim row As DataSetLISTADOS_INFORME_CONTROL.RESUMENRow = dsINFORME_EMPRESA.RESUMEN(n)
+                        Dim row As DataSetLISTADOS_INFORME_CONTROL.RESUMENRow = dsINFORME_EMPRESA.RESUMEN(n)
 
-                    If oTABLA_LEGAJOS.EXPORTAR_NOVEDADES(row.LEGAJO) Then
-                        Dim linea As String = ""
-                        ' Padding and then cutting keeps the width exact. A longer value is
-                        ' truncated, not rejected.
-                        linea &= (row.LEGAJO & Space(12)).Substring(0, 12)                 '12
-                        linea &= (row.NOMBRE & Space(50)).Substring(0, 50)                   '50
-                        ' Hours are scaled by 100 and truncated toward zero, so 7.5 becomes 750,
-                        ' 7.999 becomes 799 and -1.239 becomes -123. Str puts a leading space
-                        ' before non-negative numbers.
-                        linea &= Strings.Right(Space(15) & Str(Int(Fix(row.HORAS_N * 100))), 15)
-                        linea &= Strings.Right(Space(15) & Str(Int(Fix(row.HORAS_S * 100))), 15)
-                        linea &= Strings.Right(Space(15) & Str(Int(Fix(row.HORAS_50 * 100))), 15)
-                        linea &= Strings.Right(Space(15) & Str(Int(Fix(row.HORAS_100 * 100))), 15)
-                        ' Licences and absences are written as they are, without the 100 scaling.
-                        linea &= Strings.Right(Space(15) & Str(row.LICENCIAS), 15)
-                        linea &= Strings.Right(Space(15) & Str(row.FALTAS), 15)
+                        If oTABLA_LEGAJOS.EXPORTAR_NOVEDADES(row.LEGAJO) Then
+                            Dim linea As String = ""
+                            ' Padding and then cutting keeps the width exact. A longer value is
+                            ' truncated, not rejected.
+                            linea &= (row.LEGAJO & Space(12)).Substring(0, 12)                 '12
+                            linea &= (row.NOMBRE & Space(50)).Substring(0, 50)                   '50
+                            ' Hours are scaled by 100 and truncated toward zero, so 7.5 becomes 750,
+                            ' 7.999 becomes 799 and -1.239 becomes -123. Str puts a leading space
+                            ' before non-negative numbers.
+                            linea &= Strings.Right(Space(15) & Str(Int(Fix(row.HORAS_N * 100))), 15)
+                            linea &= Strings.Right(Space(15) & Str(Int(Fix(row.HORAS_S * 100))), 15)
+                            linea &= Strings.Right(Space(15) & Str(Int(Fix(row.HORAS_50 * 100))), 15)
+                            linea &= Strings.Right(Space(15) & Str(Int(Fix(row.HORAS_100 * 100))), 15)
+                            ' Licences and absences are written as they are, without the 100 scaling.
+                            linea &= Strings.Right(Space(15) & Str(row.LICENCIAS), 15)
+                            linea &= Strings.Right(Space(15) & Str(row.FALTAS), 15)
 
-                        sw.WriteLine(linea)
-                    End If
-                Next
+                            sw.WriteLine(linea)
+                        End If
+                    Next
 
-                sw.Close()
                 End Using
                 MessageBox.Show("Los registros han sido grabados.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Catch ex As Exception
