@@ -80,8 +80,11 @@ Public Class frmArchivos_horarios
                 Dim sql As String = oTABLA_HORARIOS.SQL & " WHERE CODIGO = " & horarioCodigo
                 Using cmd As New SqlClient.SqlCommand(sql, con)
                     Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader
-                    ' This assumes the row still exists. If it is gone, reading its fields throws.
-                    dr.Read()
+                    If Not dr.Read() Then
+                        dr.Close()
+                        MessageBox.Show("No se encontró el registro.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Exit Sub
+                    End If
                     AR.txtDescripcion.Text = dr.Item("DESCRIPCION").ToString
                     AR.pnlColor.BackColor = Color.FromArgb(dr.Item("COLOR"))
                     dr.Close()

@@ -19,9 +19,10 @@ Public Class frmArchivos_tabla_areas_grabar
                 Using cmd As New SqlClient.SqlCommand(CADENA_SELECT & " WHERE CODIGO = @CODIGO", cn)
                     cmd.Parameters.AddWithValue("@CODIGO", PARAMETRO_CODIGO)
                     Using rs As SqlClient.SqlDataReader = cmd.ExecuteReader
-                        rs.Read()
-                        txtCodigo.Text = rs("CODIGO").ToString
-                        txtDescripcion.Text = rs("DESCRIPCION").ToString
+                        If rs.Read() Then
+                            txtCodigo.Text = rs("CODIGO").ToString
+                            txtDescripcion.Text = rs("DESCRIPCION").ToString
+                        End If
                     End Using
                 End Using
             End Using

@@ -174,21 +174,22 @@ Public Class frmArchivos_tabla_legajos_grabar
             Using cmd As New SqlCommand("SELECT * FROM TABLA_LEGAJOS WHERE LEGAJO = @LEGAJO", cn)
                 cmd.Parameters.AddWithValue("@LEGAJO", PARAMETRO_LEGAJO)
                 Dim rs = cmd.ExecuteReader
-                rs.Read()
-                txtLegajo.Text = rs("LEGAJO").ToString
-                txtNombre.Text = rs("nombre").ToString
-                txtNumero_documento.Text = rs("numero_documento").ToString
-                txtTipo_sexo.SelectedValue = rs("TIPO_SEXO")
-                txtCodigo_grupo.SelectedValue = rs("CODIGO_GRUPO")
-                txtCodigo_area.SelectedValue = rs("CODIGO_AREA")
+                If rs.Read() Then
+                    txtLegajo.Text = rs("LEGAJO").ToString
+                    txtNombre.Text = rs("nombre").ToString
+                    txtNumero_documento.Text = rs("numero_documento").ToString
+                    txtTipo_sexo.SelectedValue = rs("TIPO_SEXO")
+                    txtCodigo_grupo.SelectedValue = rs("CODIGO_GRUPO")
+                    txtCodigo_area.SelectedValue = rs("CODIGO_AREA")
 
-                txtCodigo_reloj.SelectedValue = rs("CODIGO_RELOJ")
-                chkExportar_novedades.Checked = rs("EXPORTAR_NOVEDADES")
-                txtObservaciones.Text = rs("OBSERVACIONES").ToString
-                chkActivo.Checked = rs("ACTIVO")
-                chkContabilizar_horas_extras.Checked = rs("CONTABILIZAR_HORAS_EXTRAS")
-                txtTipo_horario.SelectedValue = rs("TIPO_HORARIO")
-                txtCodigo_convenio.SelectedValue = rs("CODIGO_CONVENIO")
+                    txtCodigo_reloj.SelectedValue = rs("CODIGO_RELOJ")
+                    chkExportar_novedades.Checked = rs("EXPORTAR_NOVEDADES")
+                    txtObservaciones.Text = rs("OBSERVACIONES").ToString
+                    chkActivo.Checked = rs("ACTIVO")
+                    chkContabilizar_horas_extras.Checked = rs("CONTABILIZAR_HORAS_EXTRAS")
+                    txtTipo_horario.SelectedValue = rs("TIPO_HORARIO")
+                    txtCodigo_convenio.SelectedValue = rs("CODIGO_CONVENIO")
+                End If
 
 
                 rs.Close()

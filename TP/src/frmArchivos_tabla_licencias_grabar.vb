@@ -19,10 +19,11 @@ Public Class frmArchivos_tabla_licencias_grabar
                 Using cmd As New SqlClient.SqlCommand(oTABLA_LICENCIAS.CADENA_SELECT & " WHERE CODIGO = @CODIGO", cn)
                     cmd.Parameters.AddWithValue("@CODIGO", PARAMETRO_CODIGO)
                     Using rs As SqlClient.SqlDataReader = cmd.ExecuteReader
-                        rs.Read()
-                        txtCodigo.Text = rs("CODIGO").ToString
-                        txtDescripcion.Text = rs("DESCRIPCION").ToString
-                        chkAcumula_ausencias.Checked = rs("ACUMULA_AUSENCIAS")
+                        If rs.Read() Then
+                            txtCodigo.Text = rs("CODIGO").ToString
+                            txtDescripcion.Text = rs("DESCRIPCION").ToString
+                            chkAcumula_ausencias.Checked = rs("ACUMULA_AUSENCIAS")
+                        End If
                     End Using
                 End Using
             End Using

@@ -50,12 +50,13 @@ Public Class frmArchivos_tabla_relojes_fichadores
                 SQL_CONNECTION.Open()
                 Using SQL_COMMAND As New SqlClient.SqlCommand("SELECT * FROM TABLA_RELOJES WHERE CODIGO = " & PARAMETRO_CODIGO, SQL_CONNECTION)
                     Using SQL_READER As SqlClient.SqlDataReader = SQL_COMMAND.ExecuteReader
-                        SQL_READER.Read()
-                        txtCodigo.Text = SQL_READER("CODIGO").ToString
-                        txtDescripcion.Text = SQL_READER("DESCRIPCION").ToString
-                        txtIp.Text = SQL_READER("IP").ToString
-                        txtPuerto.Text = SQL_READER("PUERTO").ToString
-                        txtTipo_reloj.SelectedValue = SQL_READER("TIPO_RELOJ")
+                        If SQL_READER.Read() Then
+                            txtCodigo.Text = SQL_READER("CODIGO").ToString
+                            txtDescripcion.Text = SQL_READER("DESCRIPCION").ToString
+                            txtIp.Text = SQL_READER("IP").ToString
+                            txtPuerto.Text = SQL_READER("PUERTO").ToString
+                            txtTipo_reloj.SelectedValue = SQL_READER("TIPO_RELOJ")
+                        End If
                         SQL_READER.Close()
                     End Using
                 End Using

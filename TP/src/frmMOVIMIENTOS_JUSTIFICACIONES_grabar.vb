@@ -55,13 +55,14 @@ Public Class frmMovimientos_justificaciones_grabar
             Using CMD As New SqlCommand("SELECT * FROM MOVIMIENTOS_JUSTIFICACIONES WHERE REGISTRO = @REGISTRO", CN)
                 CMD.Parameters.AddWithValue("@REGISTRO", PARAMETRO_REGISTRO)
                 Dim READER = CMD.ExecuteReader
-                READER.Read()
+                If READER.Read() Then
 
-                txtLegajo.Text = READER.Item("LEGAJO").ToString
-                ' Matches the ##/##/#### mask of txtFecha.
-                txtFecha.Text = Format(READER.Item("FECHA"), "dd/MM/yyyy")
-                txtTipo.SelectedValue = READER.Item("TIPO")
-                txtComentarios.Text = READER.Item("COMENTARIOS").ToString
+                    txtLegajo.Text = READER.Item("LEGAJO").ToString
+                    ' Matches the ##/##/#### mask of txtFecha.
+                    txtFecha.Text = Format(READER.Item("FECHA"), "dd/MM/yyyy")
+                    txtTipo.SelectedValue = READER.Item("TIPO")
+                    txtComentarios.Text = READER.Item("COMENTARIOS").ToString
+                End If
 
                 READER.Close()
 

@@ -18,11 +18,12 @@ Public Class frmMovimientos_feriados_grabar
                     ' settings.
                     m.Parameters.AddWithValue("@FECHA", Format(FECHA, "yyyyMMdd"))
                     Dim r As SqlDataReader = m.ExecuteReader
-                    r.Read()
-                    txtFecha.Text = Format(FECHA, "dd/MM/yyyy")
-                    txtDescripcion.Text = r.Item("DESCRIPCION").ToString
-                    chkMasculinos.Checked = CBool(r.Item("MASCULINOS"))
-                    chkFemeninos.Checked = CBool(r.Item("FEMENINOS"))
+                    If r.Read() Then
+                        txtFecha.Text = Format(FECHA, "dd/MM/yyyy")
+                        txtDescripcion.Text = r.Item("DESCRIPCION").ToString
+                        chkMasculinos.Checked = CBool(r.Item("MASCULINOS"))
+                        chkFemeninos.Checked = CBool(r.Item("FEMENINOS"))
+                    End If
                     r.Close()
                 End Using
             End Using

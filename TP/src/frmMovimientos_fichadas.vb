@@ -707,7 +707,11 @@ Public Class frmMovimientos_fichadas
                 Using vCMD As New SqlClient.SqlCommand("SELECT * FROM MOVIMIENTOS_FICHADAS WHERE REGISTRO = @REGISTRO", vCONEXION)
                     vCMD.Parameters.AddWithValue("@REGISTRO", REGISTRO)
                     Dim vDATAREADER As SqlClient.SqlDataReader = vCMD.ExecuteReader
-                    vDATAREADER.Read()
+                    If Not vDATAREADER.Read() Then
+                        vDATAREADER.Close()
+                        MessageBox.Show("No se encontró el registro.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Exit Sub
+                    End If
 
                     .PARAMETRO_REGISTRO = REGISTRO
 

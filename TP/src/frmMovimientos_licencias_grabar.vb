@@ -122,16 +122,17 @@ Public Class frmMovimientos_licencias_grabar
                 Using oCMD As New SqlCommand(sql_select, oConn)
                     Dim oDR As SqlDataReader
                     oDR = oCMD.ExecuteReader
-                    oDR.Read()
-                    txtLegajo.Text = oDR("LEGAJO").ToString
-                    ' This format fills every slot of the mask: two-digit day and month,
-                    ' four-digit year and 24-hour time.
-                    txtFecha_comienza.Text = Format(oDR("FECHA_COMIENZA"), "dd/MM/yyyy HH:mm")
-                    txtFecha_termina.Text = Format(oDR("FECHA_TERMINA"), "dd/MM/yyyy HH:mm")
-                    txtCodigo_licencia.Text = oDR("CODIGO_LICENCIA").ToString
-                    ' Set directly because loading the text does not raise LostFocus on the code
-                    ' field.
-                    txtDescripcion_licencia.Text = Melrilia_Datos_TP.oTABLA_LICENCIAS.SELECT_DESCRIPCION(CType(oDR("CODIGO_LICENCIA"), Short))
+                    If oDR.Read() Then
+                        txtLegajo.Text = oDR("LEGAJO").ToString
+                        ' This format fills every slot of the mask: two-digit day and month,
+                        ' four-digit year and 24-hour time.
+                        txtFecha_comienza.Text = Format(oDR("FECHA_COMIENZA"), "dd/MM/yyyy HH:mm")
+                        txtFecha_termina.Text = Format(oDR("FECHA_TERMINA"), "dd/MM/yyyy HH:mm")
+                        txtCodigo_licencia.Text = oDR("CODIGO_LICENCIA").ToString
+                        ' Set directly because loading the text does not raise LostFocus on the code
+                        ' field.
+                        txtDescripcion_licencia.Text = Melrilia_Datos_TP.oTABLA_LICENCIAS.SELECT_DESCRIPCION(CType(oDR("CODIGO_LICENCIA"), Short))
+                    End If
                     oDR.Close()
                 End Using
             End Using
