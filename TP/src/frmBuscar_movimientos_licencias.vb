@@ -129,19 +129,19 @@ Public Class frmBuscar_movimientos_licencias
         If Me.txtFecha_desde_desde.Text <> "  /  /" Then
             ' Casting to DATE drops the time, so an upper bound includes its whole day; yyyyMMdd
             ' yields eight digits, year then month then day.
-            CADENA_WHERE += " AND CAST(MOVIMIENTOS_LICENCIAS.FECHA_COMIENZA AS DATE) >= '" & Format(Date.Parse(Me.txtFecha_desde_desde.Text.Substring(0, 10)), "yyyyMMdd") & "'"
+            CADENA_WHERE += " AND CAST(MOVIMIENTOS_LICENCIAS.FECHA_COMIENZA AS DATE) >= '" & Format(Date.Parse(Me.txtFecha_desde_desde.Text), "yyyyMMdd") & "'"
         End If
 
         If Me.txtFecha_desde_hasta.Text <> "  /  /" Then
-            CADENA_WHERE += " AND CAST(MOVIMIENTOS_LICENCIAS.FECHA_COMIENZA AS DATE) <= '" & Format(Date.Parse(Me.txtFecha_desde_hasta.Text.Substring(0, 10)), "yyyyMMdd") & "'"
+            CADENA_WHERE += " AND CAST(MOVIMIENTOS_LICENCIAS.FECHA_COMIENZA AS DATE) <= '" & Format(Date.Parse(Me.txtFecha_desde_hasta.Text), "yyyyMMdd") & "'"
         End If
 
         If Me.txtFecha_hasta_desde.Text <> "  /  /" Then
-            CADENA_WHERE += " AND CAST(MOVIMIENTOS_LICENCIAS.FECHA_TERMINA AS DATE) >= '" & Format(Date.Parse(Me.txtFecha_hasta_desde.Text.Substring(0, 10)), "yyyyMMdd") & "'"
+            CADENA_WHERE += " AND CAST(MOVIMIENTOS_LICENCIAS.FECHA_TERMINA AS DATE) >= '" & Format(Date.Parse(Me.txtFecha_hasta_desde.Text), "yyyyMMdd") & "'"
         End If
 
         If Me.txtFecha_hasta_hasta.Text <> "  /  /" Then
-            CADENA_WHERE += " AND CAST(MOVIMIENTOS_LICENCIAS.FECHA_TERMINA AS DATE) <= '" & Format(Date.Parse(Me.txtFecha_hasta_hasta.Text.Substring(0, 10)), "yyyyMMdd") & "'"
+            CADENA_WHERE += " AND CAST(MOVIMIENTOS_LICENCIAS.FECHA_TERMINA AS DATE) <= '" & Format(Date.Parse(Me.txtFecha_hasta_hasta.Text), "yyyyMMdd") & "'"
         End If
 
         If CADENA_WHERE <> "" Then
