@@ -693,6 +693,8 @@ Public Class frmListados_movimientos_informe_periodo
         frmReportesViewer2.crv2.Refresh()
         frmReportesViewer2.ShowDialog()
         frmReportesViewer2.Dispose()
+        Rpt.Dispose()
+        Rpt2.Dispose()
 
     End Sub
 
