@@ -202,6 +202,7 @@ Public Class ArchivosTests
             End Sub)
             Ui.Answer(DialogResult.Yes, DialogResult.Yes, DialogResult.Yes)
             Ui.Click(f.ImportarToolStripButton1)
+            Assert.Contains("Ignorar y continuar?", Ui.Messages(0))
             Assert.Contains("Ignorar y continuar?", Ui.Messages(1))
             Assert.Equal("Desea agregar 2 registros?", Ui.Messages(2))
             Dim dt = TestEnv.Table("SELECT LEGAJO, NOMBRE, NUMERO_DOCUMENTO, TIPO_SEXO, CODIGO_GRUPO FROM TABLA_LEGAJOS WHERE LEGAJO IN ('9301', '9302') ORDER BY LEGAJO")
