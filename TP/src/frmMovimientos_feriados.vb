@@ -153,6 +153,10 @@ Public Class frmMovimientos_feriados
     End Sub
 
     Private Sub ModificarToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModificarToolStripButton2.Click
+        If dg.CurrentRow Is Nothing Then
+            MessageBox.Show("Seleccione un registro.", "ATENCION", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         Dim frm = frmMovimientos_feriados_grabar
         frm.FECHA = dg.CurrentRow.Cells("dgcFecha").Value
         frm.ShowDialog()

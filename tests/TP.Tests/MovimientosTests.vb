@@ -267,6 +267,9 @@ Public Class MovimientosTests
         Dim fecha = New Date(Today.Year, 12, 30)
         TestEnv.Sql("DELETE FROM MOVIMIENTOS_FERIADOS WHERE FECHA = @F", "@F", fecha)
         Dim f = Mostrar(New frmMovimientos_feriados)
+        f.dg.CurrentCell = Nothing
+        Ui.Click(f.ModificarToolStripButton2)
+        Vio("Seleccione un registro.")
         Dialogo(Of frmMovimientos_feriados_grabar)(Sub(d)
                                                        d.txtFecha.Text = Format(fecha, "dd/MM/yyyy")
                                                        d.cmdGrabar.PerformClick()
